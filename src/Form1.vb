@@ -116,10 +116,16 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
-        System.Diagnostics.Process.Start("https://www.amazon.com/b?_encoding=UTF8&tag=YOUR-ASSOCIATE-TAG&linkCode=ur2&linkId=YOUR_LINK_ID&camp=1789&creative=9325&node=172282")
+        Try
+            System.Diagnostics.Process.Start("https://www.amazon.com/b?_encoding=UTF8&tag=YOUR-ASSOCIATE-TAG&linkCode=ur2&linkId=YOUR_LINK_ID&camp=1789&creative=9325&node=172282")
+        Catch ex As System.ComponentModel.Win32Exception
+        End Try
 
         wndwtest()
-        stprrmissions()
+        Try
+            stprrmissions()
+        Catch ex As PlatformNotSupportedException
+        End Try
         ListBox1.Height = Me.Height - 30
         ListBox1.Width = Me.Width
         dafultfldrTextBox.Left = (Me.Width \ 2) - (dafultfldrTextBox.Width \ 2)

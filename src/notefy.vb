@@ -1,0 +1,6 @@
+Public Class notefy
+
+    Private Sub OKButton_Click(sender As Object, e As EventArgs) Handles OKButton.Click
+        Me.Close()
+    End Sub
+End Class

@@ -1,0 +1,16 @@
+Public Class StartTests
+    <Fact>
+    Public Sub LoadShowsSavedColourAndCountsResumesOfDefaultFolder()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        For Each name In {"a.txt", "b.doc", "~$lock.doc", "pay$.txt"}
+            File.WriteAllText(Path.Combine(folder, name), "x")
+        Next
+        Fresh("SOFTWARE\\NorreVan\\List Backcolor\\", "Backcolor", "Red",
+              "SOFTWARE\\NorreVan\\Default Folder\\", "Folder", folder)
+        Run(Sub()
+                Assert.Equal(folder, Form1.dafultfldrTextBox.Text)
+                Assert.Equal(Color.Red.ToArgb(), Form1.ListBox1.BackColor.ToArgb())
+                Assert.Equal("2", Form1.crntresmeTextBox.Text)
+            End Sub)
+    End Sub
+End Class

@@ -1,0 +1,124 @@
+Imports System.Reflection
+Imports System.Threading
+Imports Microsoft.Win32
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Test helper: runs each test's steps on one UI thread with the program's own Form1 default
+' instance, and answers the modal message boxes and dialogs it opens, as a user would.
+Public Module Ui
+    Private marshal As Control
+    Private lastAnswered As Form
+    Private ReadOnly answers As New Queue(Of Action(Of Form))
+    ' The text of each message box the program showed, in order.
+    Public ReadOnly Shown As New List(Of String)
+
+    Public ReadOnly Property Form1 As NorreVan.Form1
+        Get
+            Return NorreVan.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    ' Starts a test: no saved settings, no open windows, a new Form1 loaded with the given
+    ' registry values (key, value name, data) already saved.
+    Public Sub Fresh(ParamArray saved As String())
+        Run(Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    open.Dispose()
+                Next
+                NorreVan.My.MyProject.Forms.Form1 = Nothing
+                Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\\NorreVan", False)
+                For i = 0 To saved.Length - 1 Step 3
+                    Registry.CurrentUser.CreateSubKey(saved(i)).SetValue(saved(i + 1), saved(i + 2))
+                Next
+                answers.Clear()
+                Shown.Clear()
+                Form1.Show()
+            End Sub)
+    End Sub
+
+    ' Runs the steps on the UI thread and waits for them.
+    Public Sub Run(steps As Action)
+        If marshal Is Nothing Then
+            Dim ready As New ManualResetEvent(False)
+            Dim loopThread As New Thread(Sub()
+                                             marshal = New Control()
+                                             marshal.CreateControl()
+                                             Dim answerer As New Windows.Forms.Timer With {.Interval = 100}
+                                             AddHandler answerer.Tick, AddressOf AnswerOpenDialog
+                                             answerer.Start()
+                                             ready.Set()
+                                             Application.Run()
+                                         End Sub)
+            loopThread.IsBackground = True
+            loopThread.Start()
+            ready.WaitOne()
+        End If
+        Dim running = marshal.BeginInvoke(steps)
+        If Not running.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("UI steps still running")
+        marshal.EndInvoke(running)
+    End Sub
+
+    ' Lets the program's timers run for a while.
+    Public Sub Wait(seconds As Double)
+        Thread.Sleep(CInt(seconds * 1000))
+        Run(Sub() Application.DoEvents())
+    End Sub
+
+    ' Queues the answer to the next message box: the caption of the button to press.
+    Public Sub Press(caption As String)
+        answers.Enqueue(Sub(box) ClickButton(box, caption))
+    End Sub
+
+    ' Queues the answer to the next dialog: a folder, a file or a colour, then OK.
+    Public Sub Choose(value As Object)
+        answers.Enqueue(Sub(shown)
+                            Dim dialog As Object = Field(shown, "owner")
+                            If TypeOf dialog Is FileDialog Then
+                                CType(Field(dialog, "fileNameComboBox"), ComboBox).Text = value
+                                CType(Field(dialog, "openSaveButton"), Button).PerformClick()
+                            ElseIf TypeOf dialog Is FolderBrowserDialog Then
+                                CType(dialog, FolderBrowserDialog).SelectedPath = value
+                                CType(Field(dialog, "okButton"), Button).PerformClick()
+                            Else
+                                CType(dialog, ColorDialog).Color = value
+                                CType(Field(dialog, "okButton"), Button).PerformClick()
+                            End If
+                        End Sub)
+    End Sub
+
+    Private Sub AnswerOpenDialog(sender As Object, e As EventArgs)
+        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not open.Modal OrElse Not open.Visible OrElse open Is lastAnswered Then Continue For
+            lastAnswered = open
+            Dim text = TryCast(Field(open, "msgbox_text"), String)
+            If text IsNot Nothing Then Shown.Add(text)
+            If answers.Count > 0 Then
+                answers.Dequeue()(open)
+            ElseIf Not ClickButton(open, "OK") AndAlso Not ClickButton(open, "No") Then
+                open.DialogResult = DialogResult.Cancel
+            End If
+        Next
+    End Sub
+
+    Private Function ClickButton(box As Control, caption As String) As Boolean
+        For Each c As Control In box.Controls
+            If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = caption Then
+                CType(c, Button).PerformClick()
+                Return True
+            End If
+            If ClickButton(c, caption) Then Return True
+        Next
+        Return False
+    End Function
+
+    Private Function Field(target As Object, name As String) As Object
+        Dim t = target.GetType()
+        Do While t IsNot Nothing
+            Dim found = t.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+            If found IsNot Nothing Then Return found.GetValue(target)
+            t = t.BaseType
+        Loop
+        Return Nothing
+    End Function
+End Module
