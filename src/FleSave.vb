@@ -54,4 +54,8 @@ Public Class FleSave
 
 
     End Sub
+
+    Private Sub CanButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CanButton.Click
+        Me.Close()
+    End Sub
 End Class

@@ -137,6 +137,7 @@ Public Class Form1
 
 
         getbackcolor()
+        getforecolor()
         getdefaultfolder()
         xamaningtxtBox.Width = Me.Width
         getrsumcount()
@@ -832,6 +833,30 @@ bad:
 
     End Sub
 
+    Public Sub getforecolor()
+
+        Dim getcolor As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\NorreVan\\List Forecolor\\", False)
+        If getcolor Is Nothing Then
+
+        Else
+            Dim forecoler As String = getcolor.GetValue("Forecolor", 0).ToString
+            If forecoler = "" Then
+
+
+                Exit Sub
+            End If
+            If forecoler = "0" Then
+
+
+                Exit Sub
+            End If
+
+            ListBox1.ForeColor = Color.FromName(forecoler.ToString)
+        End If
+
+
+    End Sub
+
     Public Sub getdefaultfolder()
         Dim getfldrchk As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\NorreVan\\Default Folder\\", False)
         If getfldrchk Is Nothing Then
@@ -888,10 +913,10 @@ bad:
 
                 For Each itemstring In myitems
                     If ListBox1.Items.Contains(itemstring.ToString) Then
-                        Dim loc As Integer = InStrRev(itemstring, "\")
+                        Dim loc As Integer = InStrRev(itemstring, Path.DirectorySeparatorChar)
                         Dim size As Integer = Len(itemstring)
                         size = size - loc
-                        FileCopy(itemstring.ToString, movlocBox.Text + "\" + Microsoft.VisualBasic.Right(itemstring, size))
+                        FileCopy(itemstring.ToString, movlocBox.Text + Path.DirectorySeparatorChar + Microsoft.VisualBasic.Right(itemstring, size))
                     End If
 
                 Next
@@ -948,8 +973,7 @@ bad:
         openfle.RestoreDirectory = True
         If openfle.ShowDialog() = 1 Then
             ListBox1.Items.Clear()
-            Dim stuff As String = openfle.InitialDirectory
-            Dim sw As New StreamReader(stuff + openfle.SafeFileName.ToString)
+            Dim sw As New StreamReader(openfle.FileName.ToString)
             Do While Not sw.EndOfStream
 
                 ListBox1.Items.Add(sw.ReadLine)

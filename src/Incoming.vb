@@ -85,14 +85,14 @@ Public Class Incoming
         For Each found As String In hotestBox.Items
 
                 If hotestBox.Items.Contains(found.ToString) Then
-                    ' The name after the last backslash is kept: for "C:\cv\a.doc", posz is 6,
-                    ' nchars 11 and fchars 5, giving "a.doc". With no backslash, posz is 0 and the
-                    ' whole entry is used.
-                    posz = InStrRev(found, "\")
+                    ' The name after the last directory separator ("\" on Windows) is kept: for
+                    ' "C:\cv\a.doc", posz is 6, nchars 11 and fchars 5, giving "a.doc". With no
+                    ' separator, posz is 0 and the whole entry is used.
+                    posz = InStrRev(found, Path.DirectorySeparatorChar)
                     nchars = Len(found)
                     fchars = nchars - posz
                     newfile = Strings.Right(found, fchars)
-                    FileCopy(found.ToString, movlocBox.Text & "\" & newfile)
+                    FileCopy(found.ToString, movlocBox.Text & Path.DirectorySeparatorChar & newfile)
                 End If
 
             Next

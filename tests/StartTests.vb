@@ -1,10 +1,7 @@
 Public Class StartTests
     <Fact>
     Public Sub LoadShowsSavedColourAndCountsResumesOfDefaultFolder()
-        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        For Each name In {"a.txt", "b.doc", "~$lock.doc", "pay$.txt"}
-            File.WriteAllText(Path.Combine(folder, name), "x")
-        Next
+        Dim folder = NewFolder("x", "a.txt", "b.doc", "~$lock.doc", "pay$.txt")
         Fresh("SOFTWARE\\NorreVan\\List Backcolor\\", "Backcolor", "Red",
               "SOFTWARE\\NorreVan\\Default Folder\\", "Folder", folder)
         Run(Sub()

@@ -19,23 +19,49 @@ Public Module Ui
         End Get
     End Property
 
-    ' Starts a test: no saved settings, no open windows, a new Form1 loaded with the given
-    ' registry values (key, value name, data) already saved.
+    ' Starts a test: no saved settings but the given registry values (key, value name, data),
+    ' no open windows, and a new Form1 loaded.
     Public Sub Fresh(ParamArray saved As String())
+        Run(Sub()
+                Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\\NorreVan", False)
+                For i = 0 To saved.Length - 1 Step 3
+                    Registry.CurrentUser.CreateSubKey(saved(i)).SetValue(saved(i + 1), saved(i + 2))
+                Next
+            End Sub)
+        Restart()
+    End Sub
+
+    ' Closes every window and loads a new Form1, keeping the saved settings.
+    Public Sub Restart()
         Run(Sub()
                 For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
                     open.Dispose()
                 Next
                 NorreVan.My.MyProject.Forms.Form1 = Nothing
-                Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\\NorreVan", False)
-                For i = 0 To saved.Length - 1 Step 3
-                    Registry.CurrentUser.CreateSubKey(saved(i)).SetValue(saved(i + 1), saved(i + 2))
-                Next
                 answers.Clear()
                 Shown.Clear()
                 Form1.Show()
             End Sub)
     End Sub
+
+    ' The open windows of one kind.
+    Public Function Opened(Of T As Form)() As List(Of T)
+        Return Application.OpenForms.OfType(Of T).Where(Function(f) f.Visible).ToList()
+    End Function
+
+    ' Clicks a control that has no PerformClick, such as a label.
+    Public Sub Click(target As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ' A new empty folder holding the named files, each with the given text.
+    Public Function NewFolder(text As String, ParamArray names As String()) As String
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        For Each name In names
+            File.WriteAllText(Path.Combine(folder, name), text)
+        Next
+        Return folder
+    End Function
 
     ' Runs the steps on the UI thread and waits for them.
     Public Sub Run(steps As Action)
