@@ -1071,6 +1071,7 @@ bad:
 
         Next
         crntresmeTextBox.Text = itemcount.ToString
+        montrTimer.Start()
 
     End Sub
 

@@ -4,6 +4,8 @@ Public Class ResultsTests
         Dim folder = NewFolder("x", "a.txt", "b.txt")
         Dim target = NewFolder("")
         Fresh("SOFTWARE\\NorreVan\\Default Folder\\", "Folder", folder)
+        Run(Sub() Form1.moovpiksMenuItem.PerformClick())
+        Assert.Equal({"Resume list is emnpty."}, Shown)
         Press("OK")
         Choose(target)
         Run(Sub()
@@ -32,5 +34,98 @@ Public Class ResultsTests
                 Opened(Of NorreVan.FleSave).Single().CanButton.PerformClick()
                 Assert.Empty(Opened(Of NorreVan.FleSave))
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveSearchWritesTheListAndASecondSaveReplacesIt()
+        Dim name = Path.GetRandomFileName().Replace(".", "")
+        Dim saved = Path.Combine(Environment.CurrentDirectory, "C:\Program Files\NorreVan\Searches\" & name & ".txt")
+        Fresh()
+        Run(Sub()
+                Form1.ListBox1.Items.AddRange({"one", "two"})
+                Form1.SavSrchToolStripMenuItem.PerformClick()
+                Dim saving = Opened(Of NorreVan.FleSave).Single()
+                saving.TextBox1.Text = name
+                saving.SavButton.PerformClick()
+                Assert.Equal({"one", "two"}, File.ReadAllLines(saved))
+                Form1.ListBox1.Items.Remove("one")
+                saving.SavButton.PerformClick()
+            End Sub)
+        Assert.Equal({"two"}, File.ReadAllLines(saved))
+        File.Delete(saved)
+        Assert.Equal("Search record " & name & " saved to folder." & vbCr & "C:\Program Files\NorreVan\Searches\" & name & ".txt", Shown.Last())
+    End Sub
+
+    <Fact>
+    Public Sub SaveSearchStripsATypedDotWithAMessage()
+        Fresh()
+        Run(Sub()
+                Form1.SavSrchToolStripMenuItem.PerformClick()
+                Dim saving = Opened(Of NorreVan.FleSave).Single()
+                saving.TextBox1.Text = "jobs.txt"
+                GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(saving.TextBox1, {New KeyEventArgs(Keys.OemPeriod)})
+                Assert.Equal("jobstxt", saving.TextBox1.Text)
+            End Sub)
+        Assert.Equal({"Please enter file name only without extension."}, Shown)
+    End Sub
+
+    <Fact>
+    Public Sub ClearResultsAndClearListEmptyTheList()
+        Fresh()
+        Run(Sub()
+                Form1.ListBox1.Items.Add("a")
+                Form1.CleerResultsToolStripMenuItem.PerformClick()
+                Assert.Empty(Form1.ListBox1.Items)
+                Form1.ListBox1.Items.Add("b")
+                Form1.lstclearMenuItem.PerformClick()
+                Assert.Empty(Form1.ListBox1.Items)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UnregisteredPrintListAsksToRegisterFromMenuAndContextMenu()
+        Fresh()
+        Dim before = OrderPages()
+        Run(Sub()
+                Form1.ListBox1.Items.Add("a")
+                Form1.PrintListToolStripMenuItem.PerformClick()
+            End Sub)
+        before = OrderPages(before)
+        Run(Sub() Form1.PrntLstToolStripMenuItem1.PerformClick())
+        Assert.Equal(before + 1, OrderPages(before))
+        Assert.Equal({"You must register online to access this feature.", "You must register online to access this feature."}, Shown)
+    End Sub
+
+    <Fact>
+    Public Sub ViewResumeNeedsASelectionThenHandsTheFileToTheShell()
+        ' The shell runs an executable file, so this "resume" leaves a mark when it is opened.
+        Dim folder = NewFolder("#!/bin/sh" & vbLf & "touch opened" & vbLf, "a.sh")
+        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(folder, "a.sh")).WaitForExit()
+        Dim mark = Path.Combine(Environment.CurrentDirectory, "opened")
+        File.Delete(mark)
+        Fresh()
+        Run(Sub()
+                Form1.VueResumeToolStripMenuItem.PerformClick()
+                Form1.VueSelectedToolStripMenuItem.PerformClick()
+                Form1.ListBox1.Items.Add(Path.Combine(folder, "a.sh"))
+                Form1.ListBox1.SelectedIndex = 0
+                Form1.VueSelectedToolStripMenuItem.PerformClick()
+            End Sub)
+        Assert.Equal({"No entry selected", "No entry selected"}, Shown)
+        Threading.Thread.Sleep(500)
+        Assert.True(File.Exists(mark))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteSelectedNeedsASelectionThenRemovesIt()
+        Fresh()
+        Run(Sub()
+                Form1.ListBox1.Items.AddRange({"a", "b"})
+                Form1.DaleteSelectedToolStripMenuItem.PerformClick()
+                Form1.ListBox1.SelectedIndex = 0
+                Form1.DaleteSelectedToolStripMenuItem.PerformClick()
+                Assert.Equal({"b"}, Form1.ListBox1.Items.Cast(Of String))
+            End Sub)
+        Assert.Equal({"No entry selected"}, Shown)
     End Sub
 End Class

@@ -63,6 +63,18 @@ Public Module Ui
         Return folder
     End Function
 
+    ' How many ordering pages the Internet Explorer stand-in has received; with a count given,
+    ' first waits a little for one more than that.
+    Public Function OrderPages(Optional before As Integer = -1) As Integer
+        Dim log = Path.Combine(Environment.CurrentDirectory, "iexplore.log")
+        For i = 1 To 50
+            Dim count = If(File.Exists(log), File.ReadAllLines(log).Count(Function(l) l.EndsWith("/ResumeFilter.html")), 0)
+            If count > before Then Return count
+            Threading.Thread.Sleep(100)
+        Next
+        Return before
+    End Function
+
     ' Runs the steps on the UI thread and waits for them.
     Public Sub Run(steps As Action)
         If marshal Is Nothing Then
