@@ -60,5 +60,8 @@ Public Class HelpTests
         Wait(1.5)
         Assert.Equal(2, Opened(Of NorreVan.remind).Count)
         Run(Sub() Assert.InRange(CInt(Form1.txtTime.Text), 33, 35))
+        Dim before = OrderPages()
+        Run(Sub() Opened(Of NorreVan.remind).First().OrderButton.PerformClick())
+        Assert.Equal(before + 1, OrderPages(before))
     End Sub
 End Class

@@ -18,4 +18,45 @@ Public Class IncomingTests
         Assert.Equal({Path.Combine(target, "a.txt")}, Directory.GetFiles(target))
         Assert.Equal("File(s) copied to: " & vbCr & target, Shown.Last())
     End Sub
+
+    <Fact>
+    Public Sub ClearListDeleteSelectedAndExit()
+        Fresh()
+        Run(Sub()
+                Dim incoming = OpenIncoming("a", "b", "c")
+                incoming.DaleteSelectedToolStripMenuItem.PerformClick()
+                incoming.hotestBox.SelectedIndex = 1
+                incoming.DaleteSelectedToolStripMenuItem.PerformClick()
+                Assert.Equal({"a", "c"}, incoming.hotestBox.Items.Cast(Of String))
+                incoming.lstclearMenuItem.PerformClick()
+                Assert.Empty(incoming.hotestBox.Items)
+                incoming.ExitToolStripMenuItem1.PerformClick()
+                Assert.Empty(Opened(Of NorreVan.Incoming))
+            End Sub)
+        Assert.Equal({"No entry selected"}, Shown)
+    End Sub
+
+    <Fact>
+    Public Sub UnregisteredPrintListAsksToRegister()
+        Fresh()
+        Dim before = OrderPages()
+        Run(Sub() OpenIncoming("a").PrntLstToolStripMenuItem1.PerformClick())
+        Assert.Equal(before + 1, OrderPages(before))
+        Assert.Equal({"You must register online to access this feature."}, Shown)
+    End Sub
+
+    <Fact>
+    Public Sub ViewSelectedNeedsASelectionThenHandsTheFileToTheShell()
+        Dim resumeFile = ShellResume()
+        Fresh()
+        Run(Sub()
+                Dim incoming = OpenIncoming(resumeFile)
+                incoming.VueSelectedToolStripMenuItem.PerformClick()
+                incoming.hotestBox.SelectedIndex = 0
+                incoming.VueSelectedToolStripMenuItem.PerformClick()
+            End Sub)
+        Assert.Equal({"No entry selected"}, Shown)
+        Threading.Thread.Sleep(500)
+        Assert.True(File.Exists(ShellOpened))
+    End Sub
 End Class

@@ -98,22 +98,18 @@ Public Class ResultsTests
 
     <Fact>
     Public Sub ViewResumeNeedsASelectionThenHandsTheFileToTheShell()
-        ' The shell runs an executable file, so this "resume" leaves a mark when it is opened.
-        Dim folder = NewFolder("#!/bin/sh" & vbLf & "touch opened" & vbLf, "a.sh")
-        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(folder, "a.sh")).WaitForExit()
-        Dim mark = Path.Combine(Environment.CurrentDirectory, "opened")
-        File.Delete(mark)
+        Dim resumeFile = ShellResume()
         Fresh()
         Run(Sub()
                 Form1.VueResumeToolStripMenuItem.PerformClick()
                 Form1.VueSelectedToolStripMenuItem.PerformClick()
-                Form1.ListBox1.Items.Add(Path.Combine(folder, "a.sh"))
+                Form1.ListBox1.Items.Add(resumeFile)
                 Form1.ListBox1.SelectedIndex = 0
                 Form1.VueSelectedToolStripMenuItem.PerformClick()
             End Sub)
         Assert.Equal({"No entry selected", "No entry selected"}, Shown)
         Threading.Thread.Sleep(500)
-        Assert.True(File.Exists(mark))
+        Assert.True(File.Exists(ShellOpened))
     End Sub
 
     <Fact>

@@ -23,7 +23,12 @@ Public Module Ui
     ' no open windows, and a new Form1 loaded.
     Public Sub Fresh(ParamArray saved As String())
         Run(Sub()
-                Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\\NorreVan", False)
+                ' Mono's registry keeps each key it has opened under the name it was opened by, so
+                ' the values are cleared under the program's own key names, and the keys stay.
+                For Each setting In {"List Backcolor\\|Backcolor", "List Forecolor\\|Forecolor", "Default Folder\\|Folder", "User Name|user"}
+                    Dim key = Registry.CurrentUser.OpenSubKey("SOFTWARE\\NorreVan\\" & setting.Split("|"c)(0), True)
+                    If key IsNot Nothing Then key.DeleteValue(setting.Split("|"c)(1), False)
+                Next
                 For i = 0 To saved.Length - 1 Step 3
                     Registry.CurrentUser.CreateSubKey(saved(i)).SetValue(saved(i + 1), saved(i + 2))
                 Next
@@ -73,6 +78,18 @@ Public Module Ui
             Threading.Thread.Sleep(100)
         Next
         Return before
+    End Function
+
+    ' Where ShellResume leaves its mark when the shell opens it.
+    Public ReadOnly ShellOpened As String = Path.Combine(Environment.CurrentDirectory, "opened")
+
+    ' A "resume" that leaves the file ShellOpened when it is handed to the shell, which runs an
+    ' executable file.
+    Public Function ShellResume() As String
+        Dim resumeFile = Path.Combine(NewFolder("#!/bin/sh" & vbLf & "touch opened" & vbLf, "a.sh"), "a.sh")
+        Diagnostics.Process.Start("chmod", "+x " & resumeFile).WaitForExit()
+        File.Delete(ShellOpened)
+        Return resumeFile
     End Function
 
     ' Runs the steps on the UI thread and waits for them.
