@@ -1,12 +1,6 @@
 Imports Microsoft.Win32
 
 Public Class PreferencesTests
-    ' Opens Preferences from Form1's Settings menu.
-    Private Function OpenPreferences() As NorreVan.Preferences
-        Form1.PreferencesToolStripMenuItem.PerformClick()
-        Return Opened(Of NorreVan.Preferences).Single()
-    End Function
-
     Private Function Saved(key As String, name As String) As Object
         Dim found = Registry.CurrentUser.OpenSubKey(key)
         Return If(found Is Nothing, Nothing, found.GetValue(name))
@@ -113,11 +107,12 @@ Public Class PreferencesTests
         Run(Sub()
                 Dim settings = OpenPreferences()
                 settings.freeqncyCheckBox.Checked = True
-                For Each unit In {"Days", "Hours", "Minutes", "Seconds"}
+                Dim seconds As New Dictionary(Of String, String) From {{"Days", "172800"}, {"Hours", "7200"}, {"Minutes", "120"}, {"Seconds", "2"}}
+                For Each unit In seconds.Keys
                     settings.freeqncyComboBox.SelectedItem = unit
                     settings.nmbrslctedComboBox.SelectedItem = "2"
                     settings.StrtButton.PerformClick()
-                    Assert.Equal({"Days", 172800, "Hours", 7200, "Minutes", 120, "Seconds", 2}(Array.IndexOf({"Days", "Hours", "Minutes", "Seconds"}, unit) * 2 + 1).ToString(), Form1.ptstp.Text)
+                    Assert.Equal(seconds(unit), Form1.ptstp.Text)
                     Assert.True(Form1.montrTimer.Enabled)
                     settings.StrtButton.PerformClick()
                     Assert.Equal({"Start", "0", "0", False}, {settings.StrtButton.Text, Form1.ptstp.Text, Form1.montxt.Text, Form1.montrTimer.Enabled})

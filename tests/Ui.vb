@@ -54,6 +54,12 @@ Public Module Ui
         Return Application.OpenForms.OfType(Of T).Where(Function(f) f.Visible).ToList()
     End Function
 
+    ' Opens Preferences from Form1's Settings menu.
+    Public Function OpenPreferences() As NorreVan.Preferences
+        Form1.PreferencesToolStripMenuItem.PerformClick()
+        Return Opened(Of NorreVan.Preferences).Single()
+    End Function
+
     ' Clicks a control that has no PerformClick, such as a label.
     Public Sub Click(target As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {EventArgs.Empty})

@@ -5,8 +5,7 @@ Public Class WatchTests
         Fresh("SOFTWARE\\NorreVan\\Default Folder\\", "Folder", folder)
         Wait(2.5) ' Form1 ignores the watch for its first two seconds.
         Run(Sub()
-                Form1.PreferencesToolStripMenuItem.PerformClick()
-                Dim settings = Opened(Of NorreVan.Preferences).Single()
+                Dim settings = OpenPreferences()
                 settings.freeqncyCheckBox.Checked = True
                 settings.freeqncyComboBox.SelectedItem = "Seconds"
                 settings.nmbrslctedComboBox.SelectedItem = "1"
@@ -29,10 +28,7 @@ Public Class WatchTests
         Dim folder = NewFolder("x", "a.txt")
         Fresh("SOFTWARE\\NorreVan\\Default Folder\\", "Folder", folder)
         Wait(2.5) ' Form1 ignores the watch for its first two seconds.
-        Run(Sub()
-                Form1.PreferencesToolStripMenuItem.PerformClick()
-                Opened(Of NorreVan.Preferences).Single().insntnotifyCheckBox.Checked = True
-            End Sub)
+        Run(Sub() OpenPreferences().insntnotifyCheckBox.Checked = True)
         File.WriteAllText(Path.Combine(folder, "b.txt"), "x")
         Wait(2)
         Run(Sub() Assert.True(Form1.incmngLabel.Visible))
