@@ -328,6 +328,7 @@ Public Class Form1
 
                             MsgBox("Only one result can be shown for your search while unregistered." & Chr(13) & "For complete results register NorreVan online now.")
                             OrderToolStripMenuItem.PerformClick()
+                            xamaningtxtBox.Visible = False
                             Exit Sub
                         End If
 
@@ -1066,6 +1067,7 @@ bad:
                 End If
 
                 itemcount = itemcount + 1
+                hdnlstBox.Items.Add(itemstring)
 
             End If
 

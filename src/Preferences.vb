@@ -172,16 +172,17 @@ Public Class Preferences
             Exit Sub
         End If
         If insntnotifyCheckBox.CheckState = CheckState.Checked Then
-            'Start
-            Form1.insntnotifyCheckBox.CheckState = CheckState.Checked
+
+            ' This raises freeqncyCheckBox_CheckedChanged, whose Unchecked path unticks Form1's
+            ' "every" box, so only the immediate mode stays on. It runs before the start below,
+            ' while no watch is running for that handler to refuse.
+            freeqncyCheckBox.CheckState = CheckState.Unchecked
+
         Else
         End If
         If insntnotifyCheckBox.CheckState = CheckState.Checked Then
-
-            ' This raises freeqncyCheckBox_CheckedChanged, whose Unchecked path does nothing, so
-            ' only the immediate mode stays on.
-            freeqncyCheckBox.CheckState = CheckState.Unchecked
-
+            'Start
+            Form1.insntnotifyCheckBox.CheckState = CheckState.Checked
         Else
         End If
         If insntnotifyCheckBox.CheckState = CheckState.Unchecked Then
@@ -229,7 +230,7 @@ Public Class Preferences
 
         Else
             'Stop
-
+            Form1.freeqncyCheckBox.CheckState = CheckState.Unchecked
 
         End If
         Exit Sub

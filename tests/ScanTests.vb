@@ -56,6 +56,14 @@ Public Class ScanTests
     End Sub
 
     <Fact>
+    Public Sub UnregisteredScanHidesTheExaminingBarOverItsResult()
+        Dim folder = NewFolder("java", "a.txt")
+        Fresh()
+        Assert.Equal({Path.Combine(folder, "a.txt")}, Scan(folder, "java"))
+        Run(Sub() Assert.False(Form1.xamaningtxtBox.Visible))
+    End Sub
+
+    <Fact>
     Public Sub ScanSkipsNamesWithTildeOrDollar()
         Dim folder = NewFolder("java", "~a.txt", "b$.txt")
         Fresh()
