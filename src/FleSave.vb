@@ -6,9 +6,9 @@ Public Class FleSave
     Private Sub SavButton_Click(sender As System.Object, e As System.EventArgs) Handles SavButton.Click
 
 
-        ' The path is this folder plus the typed text plus ".txt": "jobs" gives
-        ' ...\Searches\jobs.txt, and an empty box gives ".txt".
-        Dim destinationDirectory As String = "C:\Program Files\NorreVan\Searches\"
+        ' The path is this folder, in the user's own application data, plus the typed text plus
+        ' ".txt": "jobs" gives ...\NorreVan\Searches\jobs.txt, and an empty box gives ".txt".
+        Dim destinationDirectory As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\NorreVan\Searches\"
         If (Not System.IO.Directory.Exists(destinationDirectory)) Then
             System.IO.Directory.CreateDirectory(destinationDirectory)
             System.Threading.Thread.Sleep(800)

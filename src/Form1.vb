@@ -314,6 +314,7 @@ Public Class Form1
                             RTBExtnded.Text += sr.ReadLine & Chr(13)
 
                         Loop
+                        sr.Close()
 
                         If (RTBExtnded.Text.ToString.Contains(FrstKeeMenuItem.Text.ToString) And FrstKeeMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(ScndKeeMenuItem.Text.ToString) And ScndKeeMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(ThrdToolStripMenuItem.Text.ToString) And ThrdToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(FrthToolStripMenuItem.Text.ToString) And FrthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(FthToolStripMenuItem.Text.ToString) And FthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(SxtMenuItem.Text.ToString) And SxtMenuItem.Text.Length > 0) Then
                             If ListBox1.Items.Contains(itemstring.ToString) = False Then
@@ -817,6 +818,7 @@ bad:
 
         Else
             Dim backcoler As String = getcolor.GetValue("Backcolor", 0).ToString
+            getcolor.Close()
             If backcoler = "" Then
 
 
@@ -841,6 +843,7 @@ bad:
 
         Else
             Dim forecoler As String = getcolor.GetValue("Forecolor", 0).ToString
+            getcolor.Close()
             If forecoler = "" Then
 
 
@@ -865,6 +868,7 @@ bad:
 
         Else
             Dim defaultfldr As String = getfldrchk.GetValue("Folder", 0).ToString
+            getfldrchk.Close()
             If defaultfldr = "" Then
 
 
@@ -961,15 +965,15 @@ bad:
 
     Private Sub SrchHstoryMenuItem_Click(sender As Object, e As EventArgs) Handles SrchHstoryMenuItem.Click
 
-        If System.IO.Directory.Exists("C:\Program Files\NorreVan\Searches\") = False Then
-            System.IO.Directory.CreateDirectory("C:\Program Files\NorreVan\Searches\")
+        If System.IO.Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\NorreVan\Searches\") = False Then
+            System.IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\NorreVan\Searches\")
             Thread.Sleep(1000)
 
         End If
 
         Dim openfle As New OpenFileDialog
         openfle.Title = "Open File Search Record"
-        openfle.InitialDirectory = "C:\Program Files\NorreVan\Searches\"
+        openfle.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\NorreVan\Searches\"
         openfle.Filter = "Text files (*.txt)|*.txt"
         openfle.RestoreDirectory = True
         If openfle.ShowDialog() = 1 Then
@@ -1008,6 +1012,7 @@ bad:
                 RTBExtnded.Text += sit & Chr(13)
 
             Loop
+            sr.Close()
 
         Next
 

@@ -232,7 +232,7 @@ Partial Class Preferences
         Me.nmbrslctedComboBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nmbrslctedComboBox.ForeColor = System.Drawing.SystemColors.InfoText
         Me.nmbrslctedComboBox.FormattingEnabled = True
-        Me.nmbrslctedComboBox.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60"})
+        Me.nmbrslctedComboBox.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59", "60"})
         Me.nmbrslctedComboBox.Location = New System.Drawing.Point(954, 178)
         Me.nmbrslctedComboBox.Name = "nmbrslctedComboBox"
         Me.nmbrslctedComboBox.Size = New System.Drawing.Size(39, 21)

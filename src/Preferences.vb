@@ -82,6 +82,7 @@ Public Class Preferences
         End If
         Application.DoEvents()
         key.SetValue("Backcolor", bckcolorchoicebox.Text.ToString)
+        key.Close()
     End Sub
 
 #End Region
@@ -97,6 +98,7 @@ Public Class Preferences
         End If
         Application.DoEvents()
         key.SetValue("Forecolor", frcalirchoicebox.Text.ToString)
+        key.Close()
     End Sub
 
 #End Region
@@ -141,6 +143,7 @@ Public Class Preferences
         End If
         Application.DoEvents()
         key.SetValue("Folder", devltBox.Text.ToString)
+        key.Close()
     End Sub
 
 #End Region
@@ -152,8 +155,9 @@ Public Class Preferences
     Private Sub insntnotifyCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles insntnotifyCheckBox.CheckedChanged
 
         If Form1.dafultfldrTextBox.Text = "" Then
-            MsgBox("You must select a default folder to watch first!")
-            ' Changing CheckState here raises CheckedChanged again and re-enters this handler.
+            If insntnotifyCheckBox.Checked Then MsgBox("You must select a default folder to watch first!")
+            ' Changing CheckState here raises CheckedChanged again and re-enters this handler,
+            ' which then shows no message, as the box is no longer ticked.
             insntnotifyCheckBox.CheckState = CheckState.Unchecked
             Exit Sub
         Else
@@ -167,7 +171,7 @@ Public Class Preferences
         Else
         End If
         If Not Directory.Exists(Form1.dafultfldrTextBox.Text) Then 'If dafault folder is not found
-            MsgBox("Can't find " & Form1.dafultfldrTextBox.Text.ToString & "")
+            If insntnotifyCheckBox.Checked Then MsgBox("Can't find " & Form1.dafultfldrTextBox.Text.ToString & "")
             insntnotifyCheckBox.CheckState = CheckState.Unchecked
             Exit Sub
         End If
@@ -202,7 +206,7 @@ Public Class Preferences
     Private Sub freeqncyCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles freeqncyCheckBox.CheckedChanged
 
         If Form1.dafultfldrTextBox.Text = "" Then
-            MsgBox("You must select a default folder to watch first!")
+            If freeqncyCheckBox.Checked Then MsgBox("You must select a default folder to watch first!")
             freeqncyCheckBox.CheckState = CheckState.Unchecked
             Exit Sub
         Else
@@ -214,7 +218,7 @@ Public Class Preferences
         Else
         End If
         If Not Directory.Exists(Form1.dafultfldrTextBox.Text) Then 'If default folder is not found
-            MsgBox("Can't find " & Form1.dafultfldrTextBox.Text.ToString & "")
+            If freeqncyCheckBox.Checked Then MsgBox("Can't find " & Form1.dafultfldrTextBox.Text.ToString & "")
             freeqncyCheckBox.CheckState = CheckState.Unchecked
             Exit Sub
         End If
@@ -348,10 +352,13 @@ Public Class Preferences
             Form1.montxt.Text = "0".ToString
             Form1.freeqncyComboBox.SelectedIndex = 0
             Form1.nmbrslctedComboBox.SelectedIndex = 0
-            ' Here the boxes are cleared to no selection, while Form1's boxes go back to their
+            ' Here the boxes are cleared to no selection and given back the designer's starting
+            ' texts, which Start checks as nothing chosen, while Form1's boxes go back to their
             ' first item.
             freeqncyComboBox.SelectedIndex = -1
             nmbrslctedComboBox.SelectedIndex = -1
+            freeqncyComboBox.Text = "Frequency"
+            nmbrslctedComboBox.Text = "0"
 
             Exit Sub
         Else

@@ -95,9 +95,8 @@ Public Class PreferencesTests
                 settings.freeqncyCheckBox.Checked = True
                 Assert.False(settings.StrtButton.Enabled)
             End Sub)
-        ' Unticking the box again re-enters its handler, which shows the message a second time.
         Assert.Equal({"You must select a default folder to watch first!", "Can't find " & Path.Combine(folder, "gone"),
-                      "Folder is already being monitored." & vbCr & "Click stop to end folder monitoring first."}, Shown.Distinct())
+                      "Folder is already being monitored." & vbCr & "Click stop to end folder monitoring first."}, Shown)
     End Sub
 
     <Fact>
@@ -131,7 +130,13 @@ Public Class PreferencesTests
                 settings.freeqncyComboBox.SelectedItem = "Seconds"
                 settings.StrtButton.PerformClick()
                 Assert.False(Form1.montrTimer.Enabled)
+                ' After Start and Stop, a second Start asks for the choices again.
+                settings.nmbrslctedComboBox.SelectedItem = "3"
+                settings.StrtButton.PerformClick()
+                settings.StrtButton.PerformClick()
+                settings.StrtButton.PerformClick()
+                Assert.False(Form1.montrTimer.Enabled)
             End Sub)
-        Assert.Equal({"Frequency type not selected.", "Frequency duration must be greater than zero."}, Shown)
+        Assert.Equal({"Frequency type not selected.", "Frequency duration must be greater than zero.", "Frequency type not selected."}, Shown)
     End Sub
 End Class

@@ -39,7 +39,7 @@ Public Class ResultsTests
     <Fact>
     Public Sub SaveSearchWritesTheListAndASecondSaveReplacesIt()
         Dim name = Path.GetRandomFileName().Replace(".", "")
-        Dim saved = Path.Combine(Environment.CurrentDirectory, "C:\Program Files\NorreVan\Searches\" & name & ".txt")
+        Dim saved = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\NorreVan\Searches\" & name & ".txt"
         Fresh()
         Run(Sub()
                 Form1.ListBox1.Items.AddRange({"one", "two"})
@@ -53,7 +53,7 @@ Public Class ResultsTests
             End Sub)
         Assert.Equal({"two"}, File.ReadAllLines(saved))
         File.Delete(saved)
-        Assert.Equal("Search record " & name & " saved to folder." & vbCr & "C:\Program Files\NorreVan\Searches\" & name & ".txt", Shown.Last())
+        Assert.Equal("Search record " & name & " saved to folder." & vbCr & saved, Shown.Last())
     End Sub
 
     <Fact>

@@ -53,6 +53,8 @@ Public Class ScanTests
         Assert.StartsWith(folder, listed(0))
         Assert.Equal("Only one result can be shown for your search while unregistered." & Chr(13) & "For complete results register NorreVan online now.", Shown.Single())
         Assert.Equal(before + 1, OrderPages(before))
+        ' The scan closed the file it read, so it can be opened for sole use.
+        File.Open(listed(0), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
     End Sub
 
     <Fact>
