@@ -1033,7 +1033,7 @@ bad:
             Exit Sub
         End If
 
-        If insntnotifyCheckBox.CheckState = vbUnchecked Then
+        If insntnotifyCheckBox.CheckState = CheckState.Unchecked Then
             If montrTimer.Enabled = True Then
                 montrTimer.Stop()
             End If
@@ -1092,7 +1092,7 @@ bad:
             Exit Sub
         End If
 
-        If freeqncyCheckBox.CheckState = vbChecked Then
+        If freeqncyCheckBox.CheckState = CheckState.Checked Then
             If ptstp.Text.ToString <> montxt.Text.ToString Then
                 Exit Sub
 
@@ -1182,12 +1182,12 @@ bad:
             settingswindow.devltBox.Text = dafultfldrTextBox.Text.ToString
         End If
 
-        If freeqncyCheckBox.CheckState = vbChecked Then
-            settingswindow.freeqncyCheckBox.CheckState = vbChecked
+        If freeqncyCheckBox.CheckState = CheckState.Checked Then
+            settingswindow.freeqncyCheckBox.CheckState = CheckState.Checked
         End If
 
-        If insntnotifyCheckBox.CheckState = vbChecked Then
-            settingswindow.insntnotifyCheckBox.CheckState = vbChecked
+        If insntnotifyCheckBox.CheckState = CheckState.Checked Then
+            settingswindow.insntnotifyCheckBox.CheckState = CheckState.Checked
         End If
         If montrTimer.Enabled = True Then
             settingswindow.nmbrslctedComboBox.Enabled = True
