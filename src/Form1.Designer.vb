@@ -25,14 +25,14 @@ Partial Class Form1
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.StartScanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ChoozMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FolderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ChooseFolderMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ClereKeywordsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.KeesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FrstKeeMenuItem = New System.Windows.Forms.ToolStripTextBox()
-        Me.ScndKeeMenuItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.KeywordFilterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearKeywordsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KeywordsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FrstKeyMenuItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.ScndKeyMenuItem = New System.Windows.Forms.ToolStripTextBox()
         Me.ThrdToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
         Me.FrthToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
         Me.FthToolStripMenuItem = New System.Windows.Forms.ToolStripTextBox()
@@ -40,16 +40,16 @@ Partial Class Form1
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ScanmultiplMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StartScanToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PrntlstMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CleerResultsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.moovpiksMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ResultsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearResultsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyListItemsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SavSrchToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SrchHstoryMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.prefMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PreferencesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VueResumMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VueResumeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewResumeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -70,14 +70,14 @@ Partial Class Form1
         Me.ListBox1 = New System.Windows.Forms.ListBox()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.lstclearMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DaleteSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrntLstToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VueSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.lodetxt = New System.Windows.Forms.TextBox()
         Me.movlocBox = New System.Windows.Forms.TextBox()
         Me.mnucntBox = New System.Windows.Forms.TextBox()
         Me.cntfwndBox = New System.Windows.Forms.TextBox()
-        Me.xamaningtxtBox = New System.Windows.Forms.TextBox()
+        Me.examiningtxtBox = New System.Windows.Forms.TextBox()
         Me.matchngTextBox = New System.Windows.Forms.TextBox()
         Me.montrTimer = New System.Windows.Forms.Timer(Me.components)
         Me.montxt = New System.Windows.Forms.TextBox()
@@ -101,25 +101,25 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StartScanToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.ToolStripMenuItem1, Me.PrntlstMenuItem, Me.prefMenuItem, Me.VueResumMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FolderToolStripMenuItem, Me.KeywordFilterToolStripMenuItem, Me.ToolStripMenuItem1, Me.ResultsMenuItem, Me.prefMenuItem, Me.ViewMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1192, 24)
         Me.MenuStrip1.TabIndex = 0
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'StartScanToolStripMenuItem
+        'FolderToolStripMenuItem
         '
-        Me.StartScanToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChoozMenuItem, Me.ExitToolStripMenuItem})
-        Me.StartScanToolStripMenuItem.Name = "StartScanToolStripMenuItem"
-        Me.StartScanToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
-        Me.StartScanToolStripMenuItem.Text = "Folder"
+        Me.FolderToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ChooseFolderMenuItem, Me.ExitToolStripMenuItem})
+        Me.FolderToolStripMenuItem.Name = "FolderToolStripMenuItem"
+        Me.FolderToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
+        Me.FolderToolStripMenuItem.Text = "Folder"
         '
-        'ChoozMenuItem
+        'ChooseFolderMenuItem
         '
-        Me.ChoozMenuItem.Name = "ChoozMenuItem"
-        Me.ChoozMenuItem.Size = New System.Drawing.Size(150, 22)
-        Me.ChoozMenuItem.Text = "Choose Folder"
+        Me.ChooseFolderMenuItem.Name = "ChooseFolderMenuItem"
+        Me.ChooseFolderMenuItem.Size = New System.Drawing.Size(150, 22)
+        Me.ChooseFolderMenuItem.Text = "Choose Folder"
         '
         'ExitToolStripMenuItem
         '
@@ -127,37 +127,37 @@ Partial Class Form1
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
         Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'SettingsToolStripMenuItem
+        'KeywordFilterToolStripMenuItem
         '
-        Me.SettingsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClereKeywordsMenuItem, Me.KeesMenuItem})
-        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
-        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(94, 20)
-        Me.SettingsToolStripMenuItem.Text = "Keyword Filter"
+        Me.KeywordFilterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClearKeywordsMenuItem, Me.KeywordsMenuItem})
+        Me.KeywordFilterToolStripMenuItem.Name = "KeywordFilterToolStripMenuItem"
+        Me.KeywordFilterToolStripMenuItem.Size = New System.Drawing.Size(94, 20)
+        Me.KeywordFilterToolStripMenuItem.Text = "Keyword Filter"
         '
-        'ClereKeywordsMenuItem
+        'ClearKeywordsMenuItem
         '
-        Me.ClereKeywordsMenuItem.Name = "ClereKeywordsMenuItem"
-        Me.ClereKeywordsMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.ClereKeywordsMenuItem.Text = "Clear Keywords"
+        Me.ClearKeywordsMenuItem.Name = "ClearKeywordsMenuItem"
+        Me.ClearKeywordsMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.ClearKeywordsMenuItem.Text = "Clear Keywords"
         '
-        'KeesMenuItem
+        'KeywordsMenuItem
         '
-        Me.KeesMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FrstKeeMenuItem, Me.ScndKeeMenuItem, Me.ThrdToolStripMenuItem, Me.FrthToolStripMenuItem, Me.FthToolStripMenuItem, Me.SxtMenuItem})
-        Me.KeesMenuItem.Name = "KeesMenuItem"
-        Me.KeesMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.KeesMenuItem.Text = "Keywords"
+        Me.KeywordsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FrstKeyMenuItem, Me.ScndKeyMenuItem, Me.ThrdToolStripMenuItem, Me.FrthToolStripMenuItem, Me.FthToolStripMenuItem, Me.SxtMenuItem})
+        Me.KeywordsMenuItem.Name = "KeywordsMenuItem"
+        Me.KeywordsMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.KeywordsMenuItem.Text = "Keywords"
         '
-        'FrstKeeMenuItem
+        'FrstKeyMenuItem
         '
-        Me.FrstKeeMenuItem.Name = "FrstKeeMenuItem"
-        Me.FrstKeeMenuItem.Size = New System.Drawing.Size(152, 23)
-        Me.FrstKeeMenuItem.Text = "First"
+        Me.FrstKeyMenuItem.Name = "FrstKeyMenuItem"
+        Me.FrstKeyMenuItem.Size = New System.Drawing.Size(152, 23)
+        Me.FrstKeyMenuItem.Text = "First"
         '
-        'ScndKeeMenuItem
+        'ScndKeyMenuItem
         '
-        Me.ScndKeeMenuItem.Name = "ScndKeeMenuItem"
-        Me.ScndKeeMenuItem.Size = New System.Drawing.Size(212, 23)
-        Me.ScndKeeMenuItem.Text = "Second"
+        Me.ScndKeyMenuItem.Name = "ScndKeyMenuItem"
+        Me.ScndKeyMenuItem.Size = New System.Drawing.Size(212, 23)
+        Me.ScndKeyMenuItem.Text = "Second"
         '
         'ThrdToolStripMenuItem
         '
@@ -202,24 +202,24 @@ Partial Class Form1
         Me.StartScanToolStripMenuItem1.Size = New System.Drawing.Size(155, 22)
         Me.StartScanToolStripMenuItem1.Text = "Start Scan"
         '
-        'PrntlstMenuItem
+        'ResultsMenuItem
         '
-        Me.PrntlstMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CleerResultsToolStripMenuItem, Me.moovpiksMenuItem, Me.PrintListToolStripMenuItem, Me.SavSrchToolStripMenuItem, Me.SrchHstoryMenuItem})
-        Me.PrntlstMenuItem.Name = "PrntlstMenuItem"
-        Me.PrntlstMenuItem.Size = New System.Drawing.Size(56, 20)
-        Me.PrntlstMenuItem.Text = "Results"
+        Me.ResultsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClearResultsToolStripMenuItem, Me.CopyListItemsMenuItem, Me.PrintListToolStripMenuItem, Me.SavSrchToolStripMenuItem, Me.SrchHstoryMenuItem})
+        Me.ResultsMenuItem.Name = "ResultsMenuItem"
+        Me.ResultsMenuItem.Size = New System.Drawing.Size(56, 20)
+        Me.ResultsMenuItem.Text = "Results"
         '
-        'CleerResultsToolStripMenuItem
+        'ClearResultsToolStripMenuItem
         '
-        Me.CleerResultsToolStripMenuItem.Name = "CleerResultsToolStripMenuItem"
-        Me.CleerResultsToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.CleerResultsToolStripMenuItem.Text = "Clear Results"
+        Me.ClearResultsToolStripMenuItem.Name = "ClearResultsToolStripMenuItem"
+        Me.ClearResultsToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.ClearResultsToolStripMenuItem.Text = "Clear Results"
         '
-        'moovpiksMenuItem
+        'CopyListItemsMenuItem
         '
-        Me.moovpiksMenuItem.Name = "moovpiksMenuItem"
-        Me.moovpiksMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.moovpiksMenuItem.Text = "Copy List Items"
+        Me.CopyListItemsMenuItem.Name = "CopyListItemsMenuItem"
+        Me.CopyListItemsMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.CopyListItemsMenuItem.Text = "Copy List Items"
         '
         'PrintListToolStripMenuItem
         '
@@ -252,19 +252,19 @@ Partial Class Form1
         Me.PreferencesToolStripMenuItem.Size = New System.Drawing.Size(135, 22)
         Me.PreferencesToolStripMenuItem.Text = "Preferences"
         '
-        'VueResumMenuItem
+        'ViewMenuItem
         '
-        Me.VueResumMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VueResumeToolStripMenuItem})
-        Me.VueResumMenuItem.Name = "VueResumMenuItem"
-        Me.VueResumMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.VueResumMenuItem.Text = "View"
+        Me.ViewMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ViewResumeToolStripMenuItem})
+        Me.ViewMenuItem.Name = "ViewMenuItem"
+        Me.ViewMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.ViewMenuItem.Text = "View"
         '
-        'VueResumeToolStripMenuItem
+        'ViewResumeToolStripMenuItem
         '
-        Me.VueResumeToolStripMenuItem.Name = "VueResumeToolStripMenuItem"
-        Me.VueResumeToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
-        Me.VueResumeToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.VueResumeToolStripMenuItem.Text = "View Resume"
+        Me.ViewResumeToolStripMenuItem.Name = "ViewResumeToolStripMenuItem"
+        Me.ViewResumeToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.ViewResumeToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.ViewResumeToolStripMenuItem.Text = "View Resume"
         '
         'HelpToolStripMenuItem
         '
@@ -391,7 +391,7 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lstclearMenuItem, Me.DaleteSelectedToolStripMenuItem, Me.PrntLstToolStripMenuItem1, Me.VueSelectedToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lstclearMenuItem, Me.DeleteSelectedToolStripMenuItem, Me.PrntLstToolStripMenuItem1, Me.ViewSelectedToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(155, 92)
         '
@@ -401,11 +401,11 @@ Partial Class Form1
         Me.lstclearMenuItem.Size = New System.Drawing.Size(154, 22)
         Me.lstclearMenuItem.Text = "Clear List"
         '
-        'DaleteSelectedToolStripMenuItem
+        'DeleteSelectedToolStripMenuItem
         '
-        Me.DaleteSelectedToolStripMenuItem.Name = "DaleteSelectedToolStripMenuItem"
-        Me.DaleteSelectedToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.DaleteSelectedToolStripMenuItem.Text = "Delete Selected"
+        Me.DeleteSelectedToolStripMenuItem.Name = "DeleteSelectedToolStripMenuItem"
+        Me.DeleteSelectedToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.DeleteSelectedToolStripMenuItem.Text = "Delete Selected"
         '
         'PrntLstToolStripMenuItem1
         '
@@ -413,11 +413,11 @@ Partial Class Form1
         Me.PrntLstToolStripMenuItem1.Size = New System.Drawing.Size(154, 22)
         Me.PrntLstToolStripMenuItem1.Text = "Print List"
         '
-        'VueSelectedToolStripMenuItem
+        'ViewSelectedToolStripMenuItem
         '
-        Me.VueSelectedToolStripMenuItem.Name = "VueSelectedToolStripMenuItem"
-        Me.VueSelectedToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
-        Me.VueSelectedToolStripMenuItem.Text = "View Selected"
+        Me.ViewSelectedToolStripMenuItem.Name = "ViewSelectedToolStripMenuItem"
+        Me.ViewSelectedToolStripMenuItem.Size = New System.Drawing.Size(154, 22)
+        Me.ViewSelectedToolStripMenuItem.Text = "View Selected"
         '
         'lodetxt
         '
@@ -459,15 +459,15 @@ Partial Class Form1
         Me.cntfwndBox.Text = "0"
         Me.cntfwndBox.Visible = False
         '
-        'xamaningtxtBox
+        'examiningtxtBox
         '
-        Me.xamaningtxtBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.xamaningtxtBox.ForeColor = System.Drawing.Color.SteelBlue
-        Me.xamaningtxtBox.Location = New System.Drawing.Point(0, 24)
-        Me.xamaningtxtBox.Name = "xamaningtxtBox"
-        Me.xamaningtxtBox.Size = New System.Drawing.Size(382, 20)
-        Me.xamaningtxtBox.TabIndex = 163
-        Me.xamaningtxtBox.Visible = False
+        Me.examiningtxtBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.examiningtxtBox.ForeColor = System.Drawing.Color.SteelBlue
+        Me.examiningtxtBox.Location = New System.Drawing.Point(0, 24)
+        Me.examiningtxtBox.Name = "examiningtxtBox"
+        Me.examiningtxtBox.Size = New System.Drawing.Size(382, 20)
+        Me.examiningtxtBox.TabIndex = 163
+        Me.examiningtxtBox.Visible = False
         '
         'matchngTextBox
         '
@@ -663,7 +663,7 @@ Partial Class Form1
         Me.Controls.Add(Me.insntnotifyCheckBox)
         Me.Controls.Add(Me.montxt)
         Me.Controls.Add(Me.matchngTextBox)
-        Me.Controls.Add(Me.xamaningtxtBox)
+        Me.Controls.Add(Me.examiningtxtBox)
         Me.Controls.Add(Me.cntfwndBox)
         Me.Controls.Add(Me.mnucntBox)
         Me.Controls.Add(Me.movlocBox)
@@ -690,25 +690,25 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents StartScanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FolderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeywordFilterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents KeesMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FrstKeeMenuItem As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents ClereKeywordsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ChoozMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeywordsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrstKeyMenuItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ClearKeywordsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChooseFolderMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StartScanToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents dafultfldrTextBox As System.Windows.Forms.TextBox
     Friend WithEvents RTBExtnded As rtb_hyperlinks.RichTextBoxLinks.RichTextBoxEx
-    Friend WithEvents PrntlstMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CleerResultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VueResumMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VueResumeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ResultsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearResultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewResumeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UnlockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
@@ -724,19 +724,19 @@ Partial Class Form1
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents lodetxt As System.Windows.Forms.TextBox
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents DaleteSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrntLstToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VueSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lstclearMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents moovpiksMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyListItemsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents movlocBox As System.Windows.Forms.TextBox
     Friend WithEvents ScanmultiplMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SavSrchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SrchHstoryMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnucntBox As System.Windows.Forms.TextBox
     Friend WithEvents cntfwndBox As System.Windows.Forms.TextBox
-    Friend WithEvents xamaningtxtBox As System.Windows.Forms.TextBox
-    Friend WithEvents ScndKeeMenuItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents examiningtxtBox As System.Windows.Forms.TextBox
+    Friend WithEvents ScndKeyMenuItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ThrdToolStripMenuItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents FrthToolStripMenuItem As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents FthToolStripMenuItem As System.Windows.Forms.ToolStripTextBox

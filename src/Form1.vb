@@ -8,9 +8,9 @@ Imports System.Threading
 Public Class Form1
 
 
-    Private Sub ClereKeywordsMenuItem_Click(sender As Object, e As EventArgs) Handles ClereKeywordsMenuItem.Click
-        FrstKeeMenuItem.Text = ""
-        ScndKeeMenuItem.Text = ""
+    Private Sub ClearKeywordsMenuItem_Click(sender As Object, e As EventArgs) Handles ClearKeywordsMenuItem.Click
+        FrstKeyMenuItem.Text = ""
+        ScndKeyMenuItem.Text = ""
         ThrdToolStripMenuItem.Text = ""
         FrthToolStripMenuItem.Text = ""
         FthToolStripMenuItem.Text = ""
@@ -139,7 +139,7 @@ Public Class Form1
         getbackcolor()
         getforecolor()
         getdefaultfolder()
-        xamaningtxtBox.Width = Me.Width
+        examiningtxtBox.Width = Me.Width
         getrsumcount()
 
     End Sub
@@ -215,7 +215,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ChoozMenuItem_Click(sender As Object, e As EventArgs) Handles ChoozMenuItem.Click
+    Private Sub ChooseFolderMenuItem_Click(sender As Object, e As EventArgs) Handles ChooseFolderMenuItem.Click
         If Me.FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
 
@@ -263,7 +263,7 @@ Public Class Form1
                 MsgBox("Windows can't find " & dafultfldrTextBox.Text.ToString)
             Else
 
-                If FrstKeeMenuItem.Text = "First".ToString.ToString Then
+                If FrstKeyMenuItem.Text = "First".ToString.ToString Then
                     Dim msg As String = "Are you sure you want to continue using the current keyword?" & Chr(13) & "It appears you haven't yet chosen a unique keyword for this search."
                     Dim title As String = "Start scanning?"
                     Dim style As MsgBoxStyle = MsgBoxStyle.YesNo
@@ -303,9 +303,9 @@ Public Class Form1
                             Continue For
                         End If
                         RTBExtnded.Clear()
-                        xamaningtxtBox.Visible = True
-                        xamaningtxtBox.Text = ""
-                        xamaningtxtBox.Text = "Examining file " + itemstring.ToString
+                        examiningtxtBox.Visible = True
+                        examiningtxtBox.Text = ""
+                        examiningtxtBox.Text = "Examining file " + itemstring.ToString
                         Thread.Sleep(500)
 
                         Dim sr As New StreamReader(itemstring)
@@ -316,7 +316,7 @@ Public Class Form1
                         Loop
                         sr.Close()
 
-                        If (RTBExtnded.Text.ToString.Contains(FrstKeeMenuItem.Text.ToString) And FrstKeeMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(ScndKeeMenuItem.Text.ToString) And ScndKeeMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(ThrdToolStripMenuItem.Text.ToString) And ThrdToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(FrthToolStripMenuItem.Text.ToString) And FrthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(FthToolStripMenuItem.Text.ToString) And FthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(SxtMenuItem.Text.ToString) And SxtMenuItem.Text.Length > 0) Then
+                        If (RTBExtnded.Text.ToString.Contains(FrstKeyMenuItem.Text.ToString) And FrstKeyMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(ScndKeyMenuItem.Text.ToString) And ScndKeyMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(ThrdToolStripMenuItem.Text.ToString) And ThrdToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(FrthToolStripMenuItem.Text.ToString) And FrthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(FthToolStripMenuItem.Text.ToString) And FthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(SxtMenuItem.Text.ToString) And SxtMenuItem.Text.Length > 0) Then
                             If ListBox1.Items.Contains(itemstring.ToString) = False Then
                                 matchcnt = matchngTextBox.Text
                                 matchcnt = matchcnt + 1
@@ -329,7 +329,7 @@ Public Class Form1
 
                             MsgBox("Only one result can be shown for your search while unregistered." & Chr(13) & "For complete results register NorreVan online now.")
                             OrderToolStripMenuItem.PerformClick()
-                            xamaningtxtBox.Visible = False
+                            examiningtxtBox.Visible = False
                             Exit Sub
                         End If
 
@@ -338,7 +338,7 @@ Public Class Form1
                 Next
 
 
-                xamaningtxtBox.Visible = False
+                examiningtxtBox.Visible = False
                 If matchngTextBox.Text = "0".ToString Then MsgBox("No resumes with matching keywords found.")
                 If matchngTextBox.Text.ToString <> "0".ToString Then MsgBox(matchngTextBox.Text.ToString & " resumes found with matching keywords.")
             End If
@@ -347,7 +347,7 @@ Public Class Form1
 
 
 
-    Private Sub CleerResultsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearResultsToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Dim msg As String = "Are you sure you want to clear current results?"
         Dim title As String = "Clear results?"
         Dim style As MsgBoxStyle = MsgBoxStyle.YesNo
@@ -391,7 +391,7 @@ Public Class Form1
         About.Show()
     End Sub
 
-    Private Sub VueResumeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VueResumeToolStripMenuItem.Click
+    Private Sub ViewResumeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewResumeToolStripMenuItem.Click
 
         If ListBox1.SelectedIndex = -1 Then
             MsgBox("No entry selected")
@@ -687,7 +687,7 @@ bad:
         unlock.Show()
     End Sub
 
-    Private Sub lstclearMenuItem_Click(sender As Object, e As EventArgs) Handles CleerResultsToolStripMenuItem.Click
+    Private Sub ClearResultsToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles ClearResultsToolStripMenuItem.Click
         'CLEARS THE RESULT LIST
         ListBox1.Items.Clear()
 
@@ -744,7 +744,7 @@ bad:
 
         End If
     End Sub
-    Private Sub Timer5_Tick(sender As Object, e As EventArgs) Handles loadinTimer.Tick
+    Private Sub loadinTimer_Tick(sender As Object, e As EventArgs) Handles loadinTimer.Tick
         Dim sts As String = lodetxt.Text
         Dim ji As Integer = CInt(sts)
         Dim bug As Integer = ji + 1
@@ -773,7 +773,7 @@ bad:
         helpwindow.Show()
     End Sub
 
-    Private Sub DaleteSelectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DaleteSelectedToolStripMenuItem.Click
+    Private Sub DeleteSelectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteSelectedToolStripMenuItem.Click
         'REMOVES SELECTED ITEM TO DELETE
         If ListBox1.SelectedIndex = -1 Then
             MsgBox("No entry selected")
@@ -789,13 +789,13 @@ bad:
         PrintListToolStripMenuItem.PerformClick()
     End Sub
 
-    Private Sub VueSelectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VueSelectedToolStripMenuItem.Click
+    Private Sub ViewSelectedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewSelectedToolStripMenuItem.Click
         'VIEWS SELECTED LIST ITEM
         If ListBox1.SelectedIndex = -1 Then
 
             MsgBox("No entry selected")
         Else
-            VueResumeToolStripMenuItem.PerformClick()
+            ViewResumeToolStripMenuItem.PerformClick()
         End If
     End Sub
     Private Sub PreferencesToolStripMenuItem_Click(sender As Object, e As EventArgs)
@@ -885,11 +885,11 @@ bad:
 
     End Sub
 
-    Private Sub CleerResultsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles lstclearMenuItem.Click
-        CleerResultsToolStripMenuItem.PerformClick()
+    Private Sub lstclearMenuItem_Click(sender As Object, e As EventArgs) Handles lstclearMenuItem.Click
+        ClearResultsToolStripMenuItem.PerformClick()
     End Sub
 
-    Private Sub moovpiksMenuItem_Click(sender As Object, e As EventArgs) Handles moovpiksMenuItem.Click
+    Private Sub CopyListItemsMenuItem_Click(sender As Object, e As EventArgs) Handles CopyListItemsMenuItem.Click
 
 
         If ListBox1.Items.Count = 0 Then

@@ -27,16 +27,16 @@ Partial Class Incoming
         Me.hotestBox = New System.Windows.Forms.ListBox()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.lstclearMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DaleteSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrntLstToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VueSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ViewSelectedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.capeeMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CopyListItemsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.movlocBox = New System.Windows.Forms.TextBox()
         Me.ContextMenuStrip1.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
@@ -54,7 +54,7 @@ Partial Class Incoming
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lstclearMenuItem, Me.capeeMenuItem, Me.DaleteSelectedToolStripMenuItem, Me.PrntLstToolStripMenuItem1, Me.VueSelectedToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.lstclearMenuItem, Me.CopyListItemsMenuItem, Me.DeleteSelectedToolStripMenuItem, Me.PrntLstToolStripMenuItem1, Me.ViewSelectedToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(156, 114)
         '
@@ -64,11 +64,11 @@ Partial Class Incoming
         Me.lstclearMenuItem.Size = New System.Drawing.Size(155, 22)
         Me.lstclearMenuItem.Text = "Clear List"
         '
-        'DaleteSelectedToolStripMenuItem
+        'DeleteSelectedToolStripMenuItem
         '
-        Me.DaleteSelectedToolStripMenuItem.Name = "DaleteSelectedToolStripMenuItem"
-        Me.DaleteSelectedToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.DaleteSelectedToolStripMenuItem.Text = "Delete Selected"
+        Me.DeleteSelectedToolStripMenuItem.Name = "DeleteSelectedToolStripMenuItem"
+        Me.DeleteSelectedToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.DeleteSelectedToolStripMenuItem.Text = "Delete Selected"
         '
         'PrntLstToolStripMenuItem1
         '
@@ -76,11 +76,11 @@ Partial Class Incoming
         Me.PrntLstToolStripMenuItem1.Size = New System.Drawing.Size(155, 22)
         Me.PrntLstToolStripMenuItem1.Text = "Print List"
         '
-        'VueSelectedToolStripMenuItem
+        'ViewSelectedToolStripMenuItem
         '
-        Me.VueSelectedToolStripMenuItem.Name = "VueSelectedToolStripMenuItem"
-        Me.VueSelectedToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.VueSelectedToolStripMenuItem.Text = "View Selected"
+        Me.ViewSelectedToolStripMenuItem.Name = "ViewSelectedToolStripMenuItem"
+        Me.ViewSelectedToolStripMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.ViewSelectedToolStripMenuItem.Text = "View Selected"
         '
         'RichTextBox1
         '
@@ -118,11 +118,11 @@ Partial Class Incoming
         Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(152, 22)
         Me.ExitToolStripMenuItem1.Text = "Exit"
         '
-        'capeeMenuItem
+        'CopyListItemsMenuItem
         '
-        Me.capeeMenuItem.Name = "capeeMenuItem"
-        Me.capeeMenuItem.Size = New System.Drawing.Size(155, 22)
-        Me.capeeMenuItem.Text = "Copy List Items"
+        Me.CopyListItemsMenuItem.Name = "CopyListItemsMenuItem"
+        Me.CopyListItemsMenuItem.Size = New System.Drawing.Size(155, 22)
+        Me.CopyListItemsMenuItem.Text = "Copy List Items"
         '
         'movlocBox
         '
@@ -157,15 +157,15 @@ Partial Class Incoming
     Friend WithEvents hotestBox As System.Windows.Forms.ListBox
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents lstclearMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DaleteSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrntLstToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VueSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewSelectedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents capeeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyListItemsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents movlocBox As System.Windows.Forms.TextBox
 End Class

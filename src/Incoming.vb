@@ -6,7 +6,7 @@ Public Class Incoming
 
     End Sub
 
-    Private Sub DaleteSelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DaleteSelectedToolStripMenuItem.Click
+    Private Sub DeleteSelectedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectedToolStripMenuItem.Click
         If hotestBox.SelectedIndex = -1 Then
             MsgBox("No entry selected")
         Else
@@ -60,7 +60,7 @@ Public Class Incoming
         Me.Close()
     End Sub
 
-    Private Sub capeeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles capeeMenuItem.Click
+    Private Sub CopyListItemsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyListItemsMenuItem.Click
         If hotestBox.Items.Count = 0 Then
             MsgBox("Resume list is emnpty.")
             Exit Sub
@@ -100,7 +100,7 @@ Public Class Incoming
         MsgBox("File(s) copied to: " & vbCr & movlocBox.Text.ToString)
     End Sub
 
-    Private Sub VueSelectedToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VueSelectedToolStripMenuItem.Click
+    Private Sub ViewSelectedToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ViewSelectedToolStripMenuItem.Click
         If hotestBox.SelectedIndex = -1 Then
             MsgBox("No entry selected")
             Exit Sub

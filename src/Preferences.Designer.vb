@@ -33,11 +33,11 @@ Partial Class Preferences
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.bckcolorchoicebox = New System.Windows.Forms.TextBox()
-        Me.frcalirchoicebox = New System.Windows.Forms.TextBox()
+        Me.forecolorchoicebox = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.devltBox = New System.Windows.Forms.TextBox()
         Me.brwseButton = New System.Windows.Forms.Button()
-        Me.saavButton = New System.Windows.Forms.Button()
+        Me.saveButton = New System.Windows.Forms.Button()
         Me.StrtButton = New System.Windows.Forms.Button()
         Me.freeqncyComboBox = New System.Windows.Forms.ComboBox()
         Me.freeqncyCheckBox = New System.Windows.Forms.CheckBox()
@@ -143,15 +143,15 @@ Partial Class Preferences
         Me.bckcolorchoicebox.TabIndex = 8
         Me.bckcolorchoicebox.Visible = False
         '
-        'frcalirchoicebox
+        'forecolorchoicebox
         '
-        Me.frcalirchoicebox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.frcalirchoicebox.ForeColor = System.Drawing.Color.SteelBlue
-        Me.frcalirchoicebox.Location = New System.Drawing.Point(388, 43)
-        Me.frcalirchoicebox.Name = "frcalirchoicebox"
-        Me.frcalirchoicebox.Size = New System.Drawing.Size(202, 20)
-        Me.frcalirchoicebox.TabIndex = 9
-        Me.frcalirchoicebox.Visible = False
+        Me.forecolorchoicebox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.forecolorchoicebox.ForeColor = System.Drawing.Color.SteelBlue
+        Me.forecolorchoicebox.Location = New System.Drawing.Point(388, 43)
+        Me.forecolorchoicebox.Name = "forecolorchoicebox"
+        Me.forecolorchoicebox.Size = New System.Drawing.Size(202, 20)
+        Me.forecolorchoicebox.TabIndex = 9
+        Me.forecolorchoicebox.Visible = False
         '
         'Label3
         '
@@ -182,14 +182,14 @@ Partial Class Preferences
         Me.brwseButton.Text = "Browse"
         Me.brwseButton.UseVisualStyleBackColor = True
         '
-        'saavButton
+        'saveButton
         '
-        Me.saavButton.Location = New System.Drawing.Point(893, 111)
-        Me.saavButton.Name = "saavButton"
-        Me.saavButton.Size = New System.Drawing.Size(100, 22)
-        Me.saavButton.TabIndex = 13
-        Me.saavButton.Text = "Save As Default"
-        Me.saavButton.UseVisualStyleBackColor = True
+        Me.saveButton.Location = New System.Drawing.Point(893, 111)
+        Me.saveButton.Name = "saveButton"
+        Me.saveButton.Size = New System.Drawing.Size(100, 22)
+        Me.saveButton.TabIndex = 13
+        Me.saveButton.Text = "Save As Default"
+        Me.saveButton.UseVisualStyleBackColor = True
         '
         'StrtButton
         '
@@ -284,11 +284,11 @@ Partial Class Preferences
         Me.Controls.Add(Me.freeqncyCheckBox)
         Me.Controls.Add(Me.nmbrslctedComboBox)
         Me.Controls.Add(Me.insntnotifyCheckBox)
-        Me.Controls.Add(Me.saavButton)
+        Me.Controls.Add(Me.saveButton)
         Me.Controls.Add(Me.brwseButton)
         Me.Controls.Add(Me.devltBox)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.frcalirchoicebox)
+        Me.Controls.Add(Me.forecolorchoicebox)
         Me.Controls.Add(Me.bckcolorchoicebox)
         Me.Controls.Add(Me.CheckBox2)
         Me.Controls.Add(Me.CheckBox1)
@@ -322,11 +322,11 @@ Partial Class Preferences
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents bckcolorchoicebox As System.Windows.Forms.TextBox
-    Friend WithEvents frcalirchoicebox As System.Windows.Forms.TextBox
+    Friend WithEvents forecolorchoicebox As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents devltBox As System.Windows.Forms.TextBox
     Friend WithEvents brwseButton As System.Windows.Forms.Button
-    Friend WithEvents saavButton As System.Windows.Forms.Button
+    Friend WithEvents saveButton As System.Windows.Forms.Button
     Friend WithEvents StrtButton As System.Windows.Forms.Button
     Friend WithEvents freeqncyComboBox As System.Windows.Forms.ComboBox
     Friend WithEvents freeqncyCheckBox As System.Windows.Forms.CheckBox

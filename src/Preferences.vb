@@ -51,7 +51,7 @@ Public Class Preferences
             Exit Sub
         Else
             Form1.ListBox1.ForeColor = c.Color
-            frcalirchoicebox.Text = c.Color.Name.ToString
+            forecolorchoicebox.Text = c.Color.Name.ToString
             If CheckBox2.CheckState = CheckState.Checked Then
                 setforclr()
             Else
@@ -97,7 +97,7 @@ Public Class Preferences
         Else
         End If
         Application.DoEvents()
-        key.SetValue("Forecolor", frcalirchoicebox.Text.ToString)
+        key.SetValue("Forecolor", forecolorchoicebox.Text.ToString)
         key.Close()
     End Sub
 
@@ -119,7 +119,7 @@ Public Class Preferences
         End If
     End Sub
 
-    Private Sub saavButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saavButton.Click
+    Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
         ' Only an empty path is refused here; the folder's existence is checked later, when
         ' watching starts.
         If devltBox.Text = "" Then

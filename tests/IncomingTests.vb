@@ -14,7 +14,7 @@ Public Class IncomingTests
         Press("OK")
         Choose(target)
         Press("OK")
-        Run(Sub() OpenIncoming(Path.Combine(folder, "a.txt")).capeeMenuItem.PerformClick())
+        Run(Sub() OpenIncoming(Path.Combine(folder, "a.txt")).CopyListItemsMenuItem.PerformClick())
         Assert.Equal({Path.Combine(target, "a.txt")}, Directory.GetFiles(target))
         Assert.Equal("File(s) copied to: " & vbCr & target, Shown.Last())
     End Sub
@@ -24,9 +24,9 @@ Public Class IncomingTests
         Fresh()
         Run(Sub()
                 Dim incoming = OpenIncoming("a", "b", "c")
-                incoming.DaleteSelectedToolStripMenuItem.PerformClick()
+                incoming.DeleteSelectedToolStripMenuItem.PerformClick()
                 incoming.hotestBox.SelectedIndex = 1
-                incoming.DaleteSelectedToolStripMenuItem.PerformClick()
+                incoming.DeleteSelectedToolStripMenuItem.PerformClick()
                 Assert.Equal({"a", "c"}, incoming.hotestBox.Items.Cast(Of String))
                 incoming.lstclearMenuItem.PerformClick()
                 Assert.Empty(incoming.hotestBox.Items)
@@ -51,9 +51,9 @@ Public Class IncomingTests
         Fresh()
         Run(Sub()
                 Dim incoming = OpenIncoming(resumeFile)
-                incoming.VueSelectedToolStripMenuItem.PerformClick()
+                incoming.ViewSelectedToolStripMenuItem.PerformClick()
                 incoming.hotestBox.SelectedIndex = 0
-                incoming.VueSelectedToolStripMenuItem.PerformClick()
+                incoming.ViewSelectedToolStripMenuItem.PerformClick()
             End Sub)
         Assert.Equal({"No entry selected"}, Shown)
         Threading.Thread.Sleep(500)

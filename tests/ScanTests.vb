@@ -4,7 +4,7 @@ Public Class ScanTests
         Dim listed As New List(Of String)
         Run(Sub()
                 Form1.dafultfldrTextBox.Text = folder
-                Dim boxes = {Form1.FrstKeeMenuItem, Form1.ScndKeeMenuItem, Form1.ThrdToolStripMenuItem, Form1.FrthToolStripMenuItem, Form1.FthToolStripMenuItem, Form1.SxtMenuItem}
+                Dim boxes = {Form1.FrstKeyMenuItem, Form1.ScndKeyMenuItem, Form1.ThrdToolStripMenuItem, Form1.FrthToolStripMenuItem, Form1.FthToolStripMenuItem, Form1.SxtMenuItem}
                 For i = 0 To 5
                     boxes(i).Text = If(i < keywords.Length, keywords(i), "")
                 Next
@@ -20,7 +20,7 @@ Public Class ScanTests
         Fresh()
         Choose(folder)
         Run(Sub()
-                Form1.ChoozMenuItem.PerformClick()
+                Form1.ChooseFolderMenuItem.PerformClick()
                 Assert.Equal(folder, Form1.dafultfldrTextBox.Text)
             End Sub)
     End Sub
@@ -38,8 +38,8 @@ Public Class ScanTests
     Public Sub ClearKeywordsEmptiesAllSix()
         Fresh()
         Run(Sub()
-                Form1.ClereKeywordsMenuItem.PerformClick()
-                Assert.All({Form1.FrstKeeMenuItem, Form1.ScndKeeMenuItem, Form1.ThrdToolStripMenuItem, Form1.FrthToolStripMenuItem, Form1.FthToolStripMenuItem, Form1.SxtMenuItem}, Sub(box) Assert.Equal("", box.Text))
+                Form1.ClearKeywordsMenuItem.PerformClick()
+                Assert.All({Form1.FrstKeyMenuItem, Form1.ScndKeyMenuItem, Form1.ThrdToolStripMenuItem, Form1.FrthToolStripMenuItem, Form1.FthToolStripMenuItem, Form1.SxtMenuItem}, Sub(box) Assert.Equal("", box.Text))
             End Sub)
     End Sub
 
@@ -62,7 +62,7 @@ Public Class ScanTests
         Dim folder = NewFolder("java", "a.txt")
         Fresh()
         Assert.Equal({Path.Combine(folder, "a.txt")}, Scan(folder, "java"))
-        Run(Sub() Assert.False(Form1.xamaningtxtBox.Visible))
+        Run(Sub() Assert.False(Form1.examiningtxtBox.Visible))
     End Sub
 
     <Fact>
