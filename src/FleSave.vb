@@ -14,9 +14,9 @@ Public Class FleSave
             System.Threading.Thread.Sleep(800)
         End If
         ' Create a file name for the file you want to Create()
-        If Not (System.IO.File.Exists((destinationDirectory + TextBox1.Text.ToString & ".txt").ToString)) Then
+        If Not (System.IO.File.Exists(destinationDirectory + TextBox1.Text & ".txt")) Then
 
-            Dim fs As System.IO.StreamWriter = System.IO.File.CreateText((destinationDirectory.ToString + TextBox1.Text.ToString & ".txt").ToString)
+            Dim fs As System.IO.StreamWriter = System.IO.File.CreateText(destinationDirectory + TextBox1.Text & ".txt")
             ' Reads the list from the Form1 default instance, not from myCaller.
             For Each Item In Form1.ListBox1.Items
                 fs.WriteLine(Item.ToString)
@@ -28,12 +28,12 @@ Public Class FleSave
         file = FreeFile()
         ' Output mode replaces any earlier contents, so saving under an existing name overwrites
         ' that search.
-        FileOpen(file, (destinationDirectory.ToString & TextBox1.Text.ToString & ".txt").ToString, OpenMode.Output)
+        FileOpen(file, destinationDirectory & TextBox1.Text & ".txt", OpenMode.Output)
         For Each Item In Form1.ListBox1.Items
             PrintLine(file, Item.ToString)
         Next
         FileClose(file)
-        MsgBox("Search record " & TextBox1.Text.ToString & " saved to folder." & vbCr & destinationDirectory & TextBox1.Text.ToString & ".txt")
+        MsgBox("Search record " & TextBox1.Text & " saved to folder." & vbCr & destinationDirectory & TextBox1.Text & ".txt")
 
 
     End Sub

@@ -176,7 +176,7 @@ Public Class Form1
         If dafultfldrTextBox.Text = "" Then
         Else
             If System.IO.Directory.Exists(dafultfldrTextBox.Text) = False Then
-                MsgBox("Folder not found:" & Chr(13) & dafultfldrTextBox.Text.ToString)
+                MsgBox("Folder not found:" & Chr(13) & dafultfldrTextBox.Text)
 
             Else
 
@@ -186,18 +186,18 @@ Public Class Form1
                 Dim itemcount As Integer
                 Dim msg As String
                 Dim rstfiletype As Boolean
-                msg = dafultfldrTextBox.Text.ToString
-                myitems = System.IO.Directory.GetFileSystemEntries(msg.ToString)
+                msg = dafultfldrTextBox.Text
+                myitems = System.IO.Directory.GetFileSystemEntries(msg)
                 itemcount = 0
 
                 'COUNTS THE FILES
                 For Each itemstring In myitems
                     rstfiletype = itemstring.Contains("~")
-                    If rstfiletype.ToString = True Then
+                    If rstfiletype Then
 
                     Else
                         rstfiletype = itemstring.Contains("$")
-                        If rstfiletype.ToString = True Then
+                        If rstfiletype Then
 
                             Continue For
 
@@ -219,7 +219,7 @@ Public Class Form1
         If Me.FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
 
-            Me.dafultfldrTextBox.Text = Me.FolderBrowserDialog1.SelectedPath.ToString
+            Me.dafultfldrTextBox.Text = Me.FolderBrowserDialog1.SelectedPath
         End If
 
     End Sub
@@ -259,11 +259,11 @@ Public Class Form1
 
 
         Else
-            If System.IO.Directory.Exists(dafultfldrTextBox.Text.ToString) = False Then
-                MsgBox("Windows can't find " & dafultfldrTextBox.Text.ToString)
+            If System.IO.Directory.Exists(dafultfldrTextBox.Text) = False Then
+                MsgBox("Windows can't find " & dafultfldrTextBox.Text)
             Else
 
-                If FrstKeyMenuItem.Text = "First".ToString.ToString Then
+                If FrstKeyMenuItem.Text = "First" Then
                     Dim msg As String = "Are you sure you want to continue using the current keyword?" & Chr(13) & "It appears you haven't yet chosen a unique keyword for this search."
                     Dim title As String = "Start scanning?"
                     Dim style As MsgBoxStyle = MsgBoxStyle.YesNo
@@ -282,9 +282,9 @@ Public Class Form1
                 Dim msg1 As String
                 Dim matchcnt As Integer
                 Dim rstfiletype As Boolean
-                msg1 = dafultfldrTextBox.Text.ToString
-                myitems = System.IO.Directory.GetFileSystemEntries(msg1.ToString)
-                matchngTextBox.Text = "0".ToString
+                msg1 = dafultfldrTextBox.Text
+                myitems = System.IO.Directory.GetFileSystemEntries(msg1)
+                matchngTextBox.Text = "0"
 
                 'ADD MATCHING FILES TO LIST
                 For Each itemstring In myitems
@@ -292,12 +292,12 @@ Public Class Form1
 
                     rstfiletype = itemstring.Contains("~")
 
-                    If rstfiletype.ToString = True Then
+                    If rstfiletype Then
 
                     Else
                         rstfiletype = itemstring.Contains("$")
 
-                        If rstfiletype.ToString = True Then
+                        If rstfiletype Then
 
 
                             Continue For
@@ -305,7 +305,7 @@ Public Class Form1
                         RTBExtnded.Clear()
                         examiningtxtBox.Visible = True
                         examiningtxtBox.Text = ""
-                        examiningtxtBox.Text = "Examining file " + itemstring.ToString
+                        examiningtxtBox.Text = "Examining file " + itemstring
                         Thread.Sleep(500)
 
                         Dim sr As New StreamReader(itemstring)
@@ -316,12 +316,12 @@ Public Class Form1
                         Loop
                         sr.Close()
 
-                        If (RTBExtnded.Text.ToString.Contains(FrstKeyMenuItem.Text.ToString) And FrstKeyMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(ScndKeyMenuItem.Text.ToString) And ScndKeyMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(ThrdToolStripMenuItem.Text.ToString) And ThrdToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(FrthToolStripMenuItem.Text.ToString) And FrthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(FthToolStripMenuItem.Text.ToString) And FthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.ToString.Contains(SxtMenuItem.Text.ToString) And SxtMenuItem.Text.Length > 0) Then
-                            If ListBox1.Items.Contains(itemstring.ToString) = False Then
+                        If (RTBExtnded.Text.Contains(FrstKeyMenuItem.Text) And FrstKeyMenuItem.Text.Length > 0) Or (RTBExtnded.Text.Contains(ScndKeyMenuItem.Text) And ScndKeyMenuItem.Text.Length > 0) Or (RTBExtnded.Text.Contains(ThrdToolStripMenuItem.Text) And ThrdToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.Contains(FrthToolStripMenuItem.Text) And FrthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.Contains(FthToolStripMenuItem.Text) And FthToolStripMenuItem.Text.Length > 0) Or (RTBExtnded.Text.Contains(SxtMenuItem.Text) And SxtMenuItem.Text.Length > 0) Then
+                            If ListBox1.Items.Contains(itemstring) = False Then
                                 matchcnt = matchngTextBox.Text
                                 matchcnt = matchcnt + 1
                                 matchngTextBox.Text = matchcnt.ToString
-                                ListBox1.Items.Add(itemstring.ToString)
+                                ListBox1.Items.Add(itemstring)
                             End If
                         End If
                         Application.DoEvents()
@@ -339,8 +339,8 @@ Public Class Form1
 
 
                 examiningtxtBox.Visible = False
-                If matchngTextBox.Text = "0".ToString Then MsgBox("No resumes with matching keywords found.")
-                If matchngTextBox.Text.ToString <> "0".ToString Then MsgBox(matchngTextBox.Text.ToString & " resumes found with matching keywords.")
+                If matchngTextBox.Text = "0" Then MsgBox("No resumes with matching keywords found.")
+                If matchngTextBox.Text <> "0" Then MsgBox(matchngTextBox.Text & " resumes found with matching keywords.")
             End If
         End If
     End Sub
@@ -382,7 +382,7 @@ Public Class Form1
     Private Sub ListBox1_DoubleClick(sender As Object, e As EventArgs)
         Dim selectedentry As String
         selectedentry = ListBox1.Items(ListBox1.SelectedIndex).ToString
-        Process.Start(selectedentry.ToString)
+        Process.Start(selectedentry)
 
     End Sub
 
@@ -399,7 +399,7 @@ Public Class Form1
 
             Dim selectedentry As String
             selectedentry = ListBox1.Items(ListBox1.SelectedIndex).ToString
-            Process.Start(selectedentry.ToString)
+            Process.Start(selectedentry)
         End If
     End Sub
 
@@ -715,7 +715,7 @@ bad:
         End If
 
         Dim stredit As String
-        Dim fl As String = Application.StartupPath + "\" + "Print".ToString + ".txt"
+        Dim fl As String = Application.StartupPath + "\" + "Print" + ".txt"
         Dim sw As StreamWriter = New StreamWriter(fl)
 
         Try
@@ -729,7 +729,7 @@ bad:
 
             If Not sw Is Nothing Then
 
-                CType(sw, IDisposable).Dispose()
+                sw.Dispose()
 
 
             End If
@@ -758,7 +758,7 @@ bad:
 
         If sr = 2 Then
 
-            lodetxt.Text = "0".ToString
+            lodetxt.Text = "0"
             loadinTimer.Stop()
             loadinTimer.Enabled = False
 
@@ -805,7 +805,7 @@ bad:
         preference.Show()
 
         If dafultfldrTextBox.Text.Length > 0 Then
-            preference.devltBox.Text = dafultfldrTextBox.Text.ToString
+            preference.devltBox.Text = dafultfldrTextBox.Text
         End If
     End Sub
 
@@ -830,7 +830,7 @@ bad:
                 Exit Sub
             End If
 
-            ListBox1.BackColor = Color.FromName(backcoler.ToString)
+            ListBox1.BackColor = Color.FromName(backcoler)
         End If
 
 
@@ -855,7 +855,7 @@ bad:
                 Exit Sub
             End If
 
-            ListBox1.ForeColor = Color.FromName(forecoler.ToString)
+            ListBox1.ForeColor = Color.FromName(forecoler)
         End If
 
 
@@ -880,7 +880,7 @@ bad:
                 Exit Sub
             End If
 
-            dafultfldrTextBox.Text = defaultfldr.ToString
+            dafultfldrTextBox.Text = defaultfldr
         End If
 
     End Sub
@@ -909,19 +909,19 @@ bad:
             Else
 
 
-                movlocBox.Text = vv.SelectedPath.ToString
-                Dim destine As String = movlocBox.Text.ToString
+                movlocBox.Text = vv.SelectedPath
+                Dim destine As String = movlocBox.Text
                 Dim myitems As Array
                 Dim itemstring As String
-                myitems = System.IO.Directory.GetFileSystemEntries(dafultfldrTextBox.Text.ToString)
+                myitems = System.IO.Directory.GetFileSystemEntries(dafultfldrTextBox.Text)
 
 
                 For Each itemstring In myitems
-                    If ListBox1.Items.Contains(itemstring.ToString) Then
+                    If ListBox1.Items.Contains(itemstring) Then
                         Dim loc As Integer = InStrRev(itemstring, Path.DirectorySeparatorChar)
                         Dim size As Integer = Len(itemstring)
                         size = size - loc
-                        FileCopy(itemstring.ToString, movlocBox.Text + Path.DirectorySeparatorChar + Microsoft.VisualBasic.Right(itemstring, size))
+                        FileCopy(itemstring, movlocBox.Text + Path.DirectorySeparatorChar + Microsoft.VisualBasic.Right(itemstring, size))
                     End If
 
                 Next
@@ -976,9 +976,9 @@ bad:
         openfle.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\NorreVan\Searches\"
         openfle.Filter = "Text files (*.txt)|*.txt"
         openfle.RestoreDirectory = True
-        If openfle.ShowDialog() = 1 Then
+        If openfle.ShowDialog() = DialogResult.OK Then
             ListBox1.Items.Clear()
-            Dim sw As New StreamReader(openfle.FileName.ToString)
+            Dim sw As New StreamReader(openfle.FileName)
             Do While Not sw.EndOfStream
 
                 ListBox1.Items.Add(sw.ReadLine)
@@ -996,8 +996,8 @@ bad:
         Dim itemstring As String
         Dim myitems As Array
         Dim msg As String
-        msg = dafultfldrTextBox.Text.ToString
-        myitems = System.IO.Directory.GetFileSystemEntries(msg.ToString)
+        msg = dafultfldrTextBox.Text
+        myitems = System.IO.Directory.GetFileSystemEntries(msg)
         RTBExtnded.Clear()
 
         Dim sr As StreamReader
@@ -1005,7 +1005,7 @@ bad:
         Dim itemcount As Integer
         For Each itemstring In myitems
             itemcount = 0
-            cntfwndBox.Text = "0".ToString
+            cntfwndBox.Text = "0"
             sr = New StreamReader(itemstring)
             Do While Not sr.EndOfStream
                 sit = sr.ReadLine
@@ -1042,7 +1042,7 @@ bad:
             End If
 
 
-            montxt.Text = "0".ToString
+            montxt.Text = "0"
 
             Exit Sub
 
@@ -1051,9 +1051,9 @@ bad:
         Dim itemstring As String
         Dim myitems As Array
         Dim msg As String
-        msg = dafultfldrTextBox.Text.ToString
-        myitems = System.IO.Directory.GetFileSystemEntries(msg.ToString)
-        matchngTextBox.Text = "0".ToString
+        msg = dafultfldrTextBox.Text
+        myitems = System.IO.Directory.GetFileSystemEntries(msg)
+        matchngTextBox.Text = "0"
         Dim itemcount As Integer
         itemcount = 0
 
@@ -1061,11 +1061,11 @@ bad:
         Dim rstfiletype As Boolean
         For Each itemstring In myitems
             rstfiletype = itemstring.Contains("~")
-            If rstfiletype.ToString = True Then
+            If rstfiletype Then
 
             Else
                 rstfiletype = itemstring.Contains("$")
-                If rstfiletype.ToString = True Then
+                If rstfiletype Then
 
                     Continue For
 
@@ -1093,7 +1093,7 @@ bad:
         End If
 
         If freeqncyCheckBox.CheckState = CheckState.Checked Then
-            If ptstp.Text.ToString <> montxt.Text.ToString Then
+            If ptstp.Text <> montxt.Text Then
                 Exit Sub
 
             End If
@@ -1101,8 +1101,8 @@ bad:
         Dim itemstring As String
         Dim myitems As Array
         Dim msg As String
-        msg = dafultfldrTextBox.Text.ToString
-        myitems = System.IO.Directory.GetFileSystemEntries(msg.ToString)
+        msg = dafultfldrTextBox.Text
+        myitems = System.IO.Directory.GetFileSystemEntries(msg)
         Dim itemcount As Integer
         itemcount = 0
 
@@ -1110,11 +1110,11 @@ bad:
         Dim rstfiletype As Boolean
         For Each itemstring In myitems
             rstfiletype = itemstring.Contains("~")
-            If rstfiletype.ToString = True Then
+            If rstfiletype Then
 
             Else
                 rstfiletype = itemstring.Contains("$")
-                If rstfiletype.ToString = True Then
+                If rstfiletype Then
 
                     Continue For
 
@@ -1132,21 +1132,21 @@ bad:
             Dim newresms As String = ""
             For Each itemstring In myitems
                 rstfiletype = itemstring.Contains("~")
-                If rstfiletype.ToString = True Then
+                If rstfiletype Then
 
                 Else
                     rstfiletype = itemstring.Contains("$")
-                    If rstfiletype.ToString = True Then
+                    If rstfiletype Then
 
                         Continue For
 
                     End If
-                    If hdnlstBox.Items.Contains(itemstring.ToString) Then
+                    If hdnlstBox.Items.Contains(itemstring) Then
                         Continue For
                     End If
-                    If hdnlstBox.Items.Contains(itemstring.ToString) = False Then
+                    If hdnlstBox.Items.Contains(itemstring) = False Then
 
-                        If hidnListBox2.Items.Contains(itemstring.ToString) = False Then
+                        If hidnListBox2.Items.Contains(itemstring) = False Then
                             hidnListBox2.Items.Add(itemstring)
 
                         Else
@@ -1156,12 +1156,12 @@ bad:
                     End If
                 End If
             Next
-            montxt.Text = "0".ToString
+            montxt.Text = "0"
             crntresmeTextBox.Text = itemcount.ToString
         Else
 
-            If ptstp.Text.ToString = montxt.Text.ToString Then
-                montxt.Text = "0".ToString
+            If ptstp.Text = montxt.Text Then
+                montxt.Text = "0"
             End If
         End If
 
@@ -1179,7 +1179,7 @@ bad:
         settingswindow.Show()
 
         If dafultfldrTextBox.Text.Length > 0 Then
-            settingswindow.devltBox.Text = dafultfldrTextBox.Text.ToString
+            settingswindow.devltBox.Text = dafultfldrTextBox.Text
         End If
 
         If freeqncyCheckBox.CheckState = CheckState.Checked Then

@@ -34,7 +34,7 @@ Public Class Incoming
         End If
         ' The list is written to Print.txt in the startup folder, replacing any earlier copy on
         ' every print.
-        Dim printfile As String = Application.StartupPath & "\" & "Print".ToString & ".txt"
+        Dim printfile As String = Application.StartupPath & "\" & "Print" & ".txt"
 
         Using sw As StreamWriter = New StreamWriter(printfile)
             For Each line As String In RichTextBox1.Lines
@@ -71,20 +71,20 @@ Public Class Incoming
         Dim result As DialogResult = fb.ShowDialog()
         ' Only Cancel stops the copy; any other result carries on with SelectedPath.
         If result = DialogResult.Cancel Then Exit Sub
-        movlocBox.Text = (fb.SelectedPath).ToString
+        movlocBox.Text = fb.SelectedPath
 
-        Dim mover As String = movlocBox.Text.ToString
+        Dim mover As String = movlocBox.Text
 
         Dim posz As Integer
         Dim fchars As Integer
         Dim nchars As Integer
         Dim newfile As String
 
-        Dim mtargets() As String = Directory.GetFileSystemEntries(mover.ToString)
+        Dim mtargets() As String = Directory.GetFileSystemEntries(mover)
 
         For Each found As String In hotestBox.Items
 
-                If hotestBox.Items.Contains(found.ToString) Then
+                If hotestBox.Items.Contains(found) Then
                     ' The name after the last directory separator ("\" on Windows) is kept: for
                     ' "C:\cv\a.doc", posz is 6, nchars 11 and fchars 5, giving "a.doc". With no
                     ' separator, posz is 0 and the whole entry is used.
@@ -92,12 +92,12 @@ Public Class Incoming
                     nchars = Len(found)
                     fchars = nchars - posz
                     newfile = Strings.Right(found, fchars)
-                    FileCopy(found.ToString, movlocBox.Text & Path.DirectorySeparatorChar & newfile)
+                    FileCopy(found, movlocBox.Text & Path.DirectorySeparatorChar & newfile)
                 End If
 
             Next
 
-        MsgBox("File(s) copied to: " & vbCr & movlocBox.Text.ToString)
+        MsgBox("File(s) copied to: " & vbCr & movlocBox.Text)
     End Sub
 
     Private Sub ViewSelectedToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ViewSelectedToolStripMenuItem.Click
@@ -107,6 +107,6 @@ Public Class Incoming
         End If
         Dim selsy As String = hotestBox.Items(hotestBox.SelectedIndex).ToString
         ' The entry is opened with whatever program the shell associates with it.
-        System.Diagnostics.Process.Start(selsy.ToString)
+        System.Diagnostics.Process.Start(selsy)
     End Sub
 End Class

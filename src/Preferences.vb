@@ -28,7 +28,7 @@ Public Class Preferences
             Form1.ListBox1.BackColor = c.Color
             ' Color.Name gives a known name such as "Red" for named colours, or an ARGB hex string
             ' for custom ones. That string is what gets saved.
-            bckcolorchoicebox.Text = c.Color.Name.ToString
+            bckcolorchoicebox.Text = c.Color.Name
             ' The colour is written to the registry only if the box was ticked before choosing, as
             ' its caption says.
             If CheckBox1.CheckState = CheckState.Checked Then
@@ -51,7 +51,7 @@ Public Class Preferences
             Exit Sub
         Else
             Form1.ListBox1.ForeColor = c.Color
-            forecolorchoicebox.Text = c.Color.Name.ToString
+            forecolorchoicebox.Text = c.Color.Name
             If CheckBox2.CheckState = CheckState.Checked Then
                 setforclr()
             Else
@@ -81,7 +81,7 @@ Public Class Preferences
         Else
         End If
         Application.DoEvents()
-        key.SetValue("Backcolor", bckcolorchoicebox.Text.ToString)
+        key.SetValue("Backcolor", bckcolorchoicebox.Text)
         key.Close()
     End Sub
 
@@ -97,7 +97,7 @@ Public Class Preferences
         Else
         End If
         Application.DoEvents()
-        key.SetValue("Forecolor", forecolorchoicebox.Text.ToString)
+        key.SetValue("Forecolor", forecolorchoicebox.Text)
         key.Close()
     End Sub
 
@@ -114,7 +114,7 @@ Public Class Preferences
 
         Else
 
-            devltBox.Text = fbd.SelectedPath.ToString
+            devltBox.Text = fbd.SelectedPath
 
         End If
     End Sub
@@ -126,7 +126,7 @@ Public Class Preferences
             MsgBox("No path entered to save.")
         Else
             savfldrpath() 'Save Folder Path
-            MsgBox("Path saved " & devltBox.Text.ToString)
+            MsgBox("Path saved " & devltBox.Text)
         End If
     End Sub
 
@@ -142,7 +142,7 @@ Public Class Preferences
         Else
         End If
         Application.DoEvents()
-        key.SetValue("Folder", devltBox.Text.ToString)
+        key.SetValue("Folder", devltBox.Text)
         key.Close()
     End Sub
 
@@ -171,7 +171,7 @@ Public Class Preferences
         Else
         End If
         If Not Directory.Exists(Form1.dafultfldrTextBox.Text) Then 'If dafault folder is not found
-            If insntnotifyCheckBox.Checked Then MsgBox("Can't find " & Form1.dafultfldrTextBox.Text.ToString & "")
+            If insntnotifyCheckBox.Checked Then MsgBox("Can't find " & Form1.dafultfldrTextBox.Text & "")
             insntnotifyCheckBox.CheckState = CheckState.Unchecked
             Exit Sub
         End If
@@ -218,7 +218,7 @@ Public Class Preferences
         Else
         End If
         If Not Directory.Exists(Form1.dafultfldrTextBox.Text) Then 'If default folder is not found
-            If freeqncyCheckBox.Checked Then MsgBox("Can't find " & Form1.dafultfldrTextBox.Text.ToString & "")
+            If freeqncyCheckBox.Checked Then MsgBox("Can't find " & Form1.dafultfldrTextBox.Text & "")
             freeqncyCheckBox.CheckState = CheckState.Unchecked
             Exit Sub
         End If
@@ -253,13 +253,13 @@ Public Class Preferences
         Else
         End If
         If Not Directory.Exists(Form1.dafultfldrTextBox.Text) Then 'If default folder is not found
-            MsgBox("Can't find " & Form1.dafultfldrTextBox.Text.ToString & "")
+            MsgBox("Can't find " & Form1.dafultfldrTextBox.Text & "")
             Exit Sub
         Else
         End If
 
         'If 2nd checkbox is checked and 1st combobox is empty 
-        If freeqncyCheckBox.CheckState = CheckState.Checked And freeqncyComboBox.Text = "Frequency".ToString Then
+        If freeqncyCheckBox.CheckState = CheckState.Checked And freeqncyComboBox.Text = "Frequency" Then
             MsgBox("Frequency type not selected.")
             Exit Sub
         Else
@@ -269,7 +269,7 @@ Public Class Preferences
         ' "0" and "Frequency" are the designer's starting texts for the two combo boxes. These
         ' checks compare against them as the "nothing chosen" values.
         If freeqncyCheckBox.CheckState = CheckState.Checked And
-            nmbrslctedComboBox.Text = "0".ToString Then
+            nmbrslctedComboBox.Text = "0" Then
             MsgBox("Frequency duration must be greater than zero.")
             Exit Sub
         Else
@@ -277,7 +277,7 @@ Public Class Preferences
 
         'This sets the duration of the timer FDS
         If freeqncyCheckBox.CheckState = CheckState.Checked And
-            freeqncyComboBox.Text = "Days".ToString Then
+            freeqncyComboBox.Text = "Days" Then
             ' The interval is stored in seconds. For example, 2 Days gives 2 * 86400 = 172800, and
             ' 3 Hours gives 10800. The number text must convert with CInt.
             Form1.ptstp.Text = CInt(nmbrslctedComboBox.Text) * 86400
@@ -285,35 +285,35 @@ Public Class Preferences
         End If
 
         If freeqncyCheckBox.CheckState = CheckState.Checked And
-            freeqncyComboBox.Text = "Hours".ToString Then
+            freeqncyComboBox.Text = "Hours" Then
             Form1.ptstp.Text = CInt(nmbrslctedComboBox.Text) * 3600
         Else
         End If
 
         If freeqncyCheckBox.CheckState = CheckState.Checked And
-            freeqncyComboBox.Text = "Minutes".ToString Then
+            freeqncyComboBox.Text = "Minutes" Then
             Form1.ptstp.Text = CInt(nmbrslctedComboBox.Text) * 60
         Else
         End If
 
         If freeqncyCheckBox.CheckState = CheckState.Checked And
-            freeqncyComboBox.Text = "Seconds".ToString Then
+            freeqncyComboBox.Text = "Seconds" Then
             Form1.ptstp.Text = CInt(nmbrslctedComboBox.Text)
         Else
         End If
 
         ' The button caption is the Start/Stop state. The Start branch exits after flipping it to
         ' "Stop", so the Stop branch below only runs when the caption was already "Stop" on entry.
-        If StrtButton.Text = "Start".ToString Then
+        If StrtButton.Text = "Start" Then
 
             ' Form1's combo boxes are set by index, so they must hold their items in the same
             ' order as these.
             Form1.freeqncyComboBox.SelectedIndex = freeqncyComboBox.SelectedIndex
             Form1.nmbrslctedComboBox.SelectedIndex = nmbrslctedComboBox.SelectedIndex
 
-            Dim Lst As String = Form1.dafultfldrTextBox.Text.ToString 'Create list of files
+            Dim Lst As String = Form1.dafultfldrTextBox.Text 'Create list of files
             Dim fileslst As Array
-            fileslst = GetFileSystemEntries(Lst.ToString)
+            fileslst = GetFileSystemEntries(Lst)
             Dim Iwrdcnt As Integer = 0
             ' GetFileSystemEntries returns full paths of both files and subfolders. An entry is
             ' skipped if "~" or "$" appears anywhere in that path, including the folder part.
@@ -321,10 +321,10 @@ Public Class Preferences
                 Dim cntains As Boolean
                 'should not include '~', '$'
                 cntains = [resume].Contains("~") 'Ignore
-                If cntains.ToString = True Then
+                If cntains Then
                 Else
                     cntains = [resume].Contains("$") 'Ignore
-                    If cntains.ToString = True Then
+                    If cntains Then
 
                     Else
                         ' Entries are appended to Form1.hdnlstBox for counting. Nothing is removed
@@ -343,13 +343,13 @@ Public Class Preferences
         Else
         End If
 
-        If StrtButton.Text = "Stop".ToString Then
+        If StrtButton.Text = "Stop" Then
 
             StrtButton.Text = "Start"
             Form1.montrTimer.Enabled = False
             Form1.montrTimer.Stop()
-            Form1.ptstp.Text = "0".ToString
-            Form1.montxt.Text = "0".ToString
+            Form1.ptstp.Text = "0"
+            Form1.montxt.Text = "0"
             Form1.freeqncyComboBox.SelectedIndex = 0
             Form1.nmbrslctedComboBox.SelectedIndex = 0
             ' Here the boxes are cleared to no selection and given back the designer's starting
