@@ -184,10 +184,8 @@ Public Class Form1
                 Dim itemstring As String
                 Dim myitems As Array
                 Dim itemcount As Integer
-                Dim msg As String
                 Dim rstfiletype As Boolean
-                msg = dafultfldrTextBox.Text
-                myitems = System.IO.Directory.GetFileSystemEntries(msg)
+                myitems = System.IO.Directory.GetFileSystemEntries(dafultfldrTextBox.Text)
                 itemcount = 0
 
                 'COUNTS THE FILES
@@ -279,11 +277,9 @@ Public Class Form1
 
                 Dim itemstring As String
                 Dim myitems As Array
-                Dim msg1 As String
                 Dim matchcnt As Integer
                 Dim rstfiletype As Boolean
-                msg1 = dafultfldrTextBox.Text
-                myitems = System.IO.Directory.GetFileSystemEntries(msg1)
+                myitems = System.IO.Directory.GetFileSystemEntries(dafultfldrTextBox.Text)
                 matchngTextBox.Text = "0"
 
                 'ADD MATCHING FILES TO LIST
@@ -745,18 +741,13 @@ bad:
         End If
     End Sub
     Private Sub loadinTimer_Tick(sender As Object, e As EventArgs) Handles loadinTimer.Tick
-        Dim sts As String = lodetxt.Text
-        Dim ji As Integer = CInt(sts)
-        Dim bug As Integer = ji + 1
-        lodetxt.Text = CStr(bug)
+        lodetxt.Text = CStr(CInt(lodetxt.Text) + 1)
     End Sub
 
     Private Sub lodetxt_TextChanged(sender As Object, e As EventArgs) Handles lodetxt.TextChanged
 
-        Dim nxstp As String = lodetxt.Text
-        Dim sr As Integer = CInt(nxstp)
 
-        If sr = 2 Then
+        If CInt(lodetxt.Text) = 2 Then
 
             lodetxt.Text = "0"
             loadinTimer.Stop()
@@ -910,7 +901,6 @@ bad:
 
 
                 movlocBox.Text = vv.SelectedPath
-                Dim destine As String = movlocBox.Text
                 Dim myitems As Array
                 Dim itemstring As String
                 myitems = System.IO.Directory.GetFileSystemEntries(dafultfldrTextBox.Text)
@@ -995,9 +985,7 @@ bad:
 
         Dim itemstring As String
         Dim myitems As Array
-        Dim msg As String
-        msg = dafultfldrTextBox.Text
-        myitems = System.IO.Directory.GetFileSystemEntries(msg)
+        myitems = System.IO.Directory.GetFileSystemEntries(dafultfldrTextBox.Text)
         RTBExtnded.Clear()
 
         Dim sr As StreamReader
@@ -1021,10 +1009,7 @@ bad:
 
     Private Sub montrTimer_Tick(sender As Object, e As EventArgs) Handles montrTimer.Tick
 
-        Dim nxstp As String = montxt.Text
-        Dim sr As Integer = CInt(nxstp)
-        Dim bug As Integer = sr + 1
-        montxt.Text = CStr(bug)
+        montxt.Text = CStr(CInt(montxt.Text) + 1)
 
     End Sub
 
@@ -1050,9 +1035,7 @@ bad:
 
         Dim itemstring As String
         Dim myitems As Array
-        Dim msg As String
-        msg = dafultfldrTextBox.Text
-        myitems = System.IO.Directory.GetFileSystemEntries(msg)
+        myitems = System.IO.Directory.GetFileSystemEntries(dafultfldrTextBox.Text)
         matchngTextBox.Text = "0"
         Dim itemcount As Integer
         itemcount = 0
@@ -1100,9 +1083,7 @@ bad:
         End If
         Dim itemstring As String
         Dim myitems As Array
-        Dim msg As String
-        msg = dafultfldrTextBox.Text
-        myitems = System.IO.Directory.GetFileSystemEntries(msg)
+        myitems = System.IO.Directory.GetFileSystemEntries(dafultfldrTextBox.Text)
         Dim itemcount As Integer
         itemcount = 0
 

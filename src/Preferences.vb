@@ -243,7 +243,7 @@ Public Class Preferences
 
 #End Region
 
-#Region "This is what I used "
+#Region "Start or Stop Watching"
 
     Private Sub StrtButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StrtButton.Click
 
@@ -329,8 +329,7 @@ Public Class Preferences
                     Else
                         ' Entries are appended to Form1.hdnlstBox for counting. Nothing is removed
                         ' from it here.
-                        Dim i As Integer = Form1.hdnlstBox.Items.Add([resume])
-                        i.ToString() 'Doc QTY From
+                        Form1.hdnlstBox.Items.Add([resume])
                     End If
                 End If
             Next
